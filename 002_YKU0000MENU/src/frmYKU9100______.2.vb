@@ -20,7 +20,7 @@ Partial Public Class frmYKU9100_従業員入力
         Public blnDataLoad As Boolean
         Public intMode As Integer
         Public ControlIndex As eControlIndex
-        Public enm起動 As cls_認証2014.EN_起動MODE
+        Public enm起動 As cls_YKU会社.EN_起動MODE
         Public strDBPath As String
         Public bln更新 As Boolean
         Public int選択社員No As Integer
@@ -139,12 +139,12 @@ Partial Public Class frmYKU9100_従業員入力
         End Select
     End Sub
 
-    Private Sub Chk_退職表示_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Chk_退職表示_CheckedChanged(sender As Object, e As EventArgs) Handles Chk_退職表示.CheckedChanged
         Set_List()
     End Sub
 #End Region
 
-    Private Sub btn_LOG_Click(sender As Object, e As System.EventArgs)
+    Private Sub btn_LOG_Click(sender As Object, e As System.EventArgs) Handles btn_LOG.Click
         ' An empty name means no employee is selected, so nothing is exported.
         If txt_氏名.Text = "" Then MsgBox("出力する社員を選択してください", MsgBoxStyle.Information, "確認") : Exit Sub
         Dim strTopPath As String

@@ -85,8 +85,11 @@ namespace GrapeCity.Win.Containers
                     sf.LineAlignment = StringAlignment.Center;
                     if (f.WrapMode == TextWrapMode.NoWrap) sf.FormatFlags |= StringFormatFlags.NoWrap;
                     if (f.WrapMode == TextWrapMode.Ellipsis) sf.Trimming = StringTrimming.EllipsisCharacter;
-                    if (f.Orientation == CaptionOrientation.Left) sf.FormatFlags |= StringFormatFlags.DirectionVertical;
-                    e.Graphics.DrawString(kv.Value, f.Font ?? Font, b, r, sf);
+                    // libgdiplus places DirectionVertical text off its box, so vertical text is
+                    // drawn as upright characters one per line.
+                    string text = kv.Value;
+                    if (f.Orientation == CaptionOrientation.Left) { text = string.Join("\n", text.ToCharArray()); sf.FormatFlags |= StringFormatFlags.NoWrap; }
+                    e.Graphics.DrawString(text, f.Font ?? Font, b, r, sf);
                 }
             }
         }
