@@ -104,7 +104,7 @@ Partial Public Class frmYKU9100_従業員入力
         cmb_生年月日_月.Enabled = blnEnabled
         cmb_生年月日_日.Enabled = blnEnabled
         cmb_入社日付_年.Enabled = blnEnabled
-        cmb_生年月日_月.Enabled = blnEnabled
+        cmb_入社日付_月.Enabled = blnEnabled
         cmb_入社日付_日.Enabled = blnEnabled
         cmb_勤務形態.Enabled = blnEnabled
         cmb_週所定労働日数.Enabled = blnEnabled

@@ -85,9 +85,9 @@ Partial Public Class frmYKU9100_従業員入力
     Private Sub frmYKU9100_従業員入力_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Up, Keys.Down, Keys.Enter
-                ' Enter still presses a button, the grid keeps its keys, and an open list keeps its arrows.
+                ' Enter still presses a button, the grid keeps its keys, Alt+Down opens a list, and an open list keeps its arrows.
                 If e.KeyCode = Keys.Enter AndAlso TypeOf ActiveControl Is Button Then Exit Sub
-                If TypeOf ActiveControl Is DataGridView Then Exit Sub
+                If TypeOf ActiveControl Is DataGridView OrElse e.Alt Then Exit Sub
                 If TypeOf ActiveControl Is ComboBox AndAlso CType(ActiveControl, ComboBox).DroppedDown Then Exit Sub
                 SelectNextControl(ActiveControl, CBool(IIf(e.KeyCode = Keys.Up, False, IIf(e.Modifiers = Keys.Shift, False, True))), True, True, True)
                 e.Handled = True
