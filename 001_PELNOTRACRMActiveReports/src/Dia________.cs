@@ -153,6 +153,7 @@ namespace PELNOTRA.CRM.ActiveReports
 		set
 		{
 			m_doc = value;
+			arv_プレビュー.Document = value;
 		}
 	}
 	#endregion
