@@ -36,7 +36,7 @@ Partial Public Class frmYKU9100_従業員入力
             m_Local.enm起動 = value
         End Set
     End Property
-    ''' <summary>データベースのパス（入出力のファイルを置く既定のフォルダ）</summary>
+    ''' <summary>データフォルダ（入出力のファイルを置く既定のフォルダ）</summary>
     Public WriteOnly Property DBPath() As String
         Set(ByVal value As String)
             m_Local.strDBPath = value

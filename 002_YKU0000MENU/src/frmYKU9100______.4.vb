@@ -220,9 +220,11 @@ Partial Public Class frmYKU9100_従業員入力
         m_mnu入出力.Show(btn_入出力, New Point(0, btn_入出力.Height))
     End Sub
 
+    ''' <summary>入出力のファイルを置く既定のフォルダ: データフォルダ（無ければドキュメント）</summary>
     Private Function Get_入出力フォルダ() As String
-        If (m_Local.strDBPath & "") = "" Then Return Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        Return System.IO.Path.GetDirectoryName(m_Local.strDBPath.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
+        Dim strPath As String = (m_Local.strDBPath & "").Replace("\"c, System.IO.Path.DirectorySeparatorChar)
+        If strPath <> "" AndAlso System.IO.Directory.Exists(strPath) Then Return System.IO.Path.GetFullPath(strPath)
+        Return Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
     End Function
 
     Private Sub Save_社員ファイル(sender As Object, e As EventArgs)
