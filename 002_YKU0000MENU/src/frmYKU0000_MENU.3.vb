@@ -16,7 +16,7 @@ Partial Public Class frmYKU0000_MENU
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         m_Local.blnFirst = True
-        Dim strC_Drive As String = System.Environment.SystemDirectory.Substring(0, 3)
+        Dim strC_Drive As String = Strings.Left(System.Environment.SystemDirectory, 3)
         Dim strFold As String = strC_Drive + "pellalin\有給"
         If m_clsICF.IsFileFolder(strFold, True) = False Then
             Return
@@ -107,6 +107,9 @@ Partial Public Class frmYKU0000_MENU
     End Function
 
     Private Sub frmYKU0000_MENU_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+        ' Mono raises Shown again whenever the form is made visible (below): the start runs once.
+        If m_Local.blnFirst = False Then Exit Sub
+        m_Local.blnFirst = False
         m_clsLOG.LogFileWrite("frmYKU0000_MENU", "frmYKU0000_MENU_Shown(1)", Now.ToString("yyyyMMdd HHmmss"), "起動ログ.log")
         Me.Visible = False
         If m_Local.blnDemoVersion = False Then
@@ -573,7 +576,7 @@ Partial Public Class frmYKU0000_MENU
     End Function
 
     Private Function Chk_IniFile() As Boolean
-        Dim strC_Drive As String = System.Environment.SystemDirectory.Substring(0, 3)
+        Dim strC_Drive As String = Strings.Left(System.Environment.SystemDirectory, 3)
         Dim strFold As String = strC_Drive + "pellalin\有給"
         m_Local.blnMYINIT = False
         Chk_IniFile = False

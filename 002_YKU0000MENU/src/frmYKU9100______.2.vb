@@ -20,7 +20,7 @@ Partial Public Class frmYKU9100_従業員入力
         Public blnDataLoad As Boolean
         Public intMode As Integer
         Public ControlIndex As eControlIndex
-        Public enm起動 As cls_認証2014.EN_起動MODE
+        Public enm起動 As cls_YKU会社.EN_起動MODE
         Public strDBPath As String
         Public bln更新 As Boolean
         Public int選択社員No As Integer
