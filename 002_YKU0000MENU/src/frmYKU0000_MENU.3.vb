@@ -205,6 +205,9 @@ Partial Public Class frmYKU0000_MENU
                         strSQL = strSQL + Now.ToString("yyyyMMdd")
                         strSQL = strSQL + " );"
                         m_clsICF.ExecQuery(strSQL)
+                    Else
+                        ' Without the trial started the program does not run.
+                        End
                     End If
                 End With
                 dlg.Dispose()
@@ -343,7 +346,7 @@ Partial Public Class frmYKU0000_MENU
 
         With objYKU会社
             .ConnectionString = m_Local.strConnectionString
-            .会社CD = 0
+            .会社CD = m_Local.int会社CD
             If .Read(0) Then
                 If .Pass管理 = True AndAlso .PassWord.Length > 0 Then
                     Dim obj As New frmYKU0005_Login

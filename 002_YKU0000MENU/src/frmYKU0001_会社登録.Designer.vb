@@ -39,7 +39,7 @@ Partial Class frmYKU0001_会社登録
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.StartPosition = FormStartPosition.CenterScreen
-        Me.ClientSize = New Size(620, 670)
+        Me.ClientSize = New Size(620, 685)
 
         txt_会社名 = New TextBox With {.MaxLength = 50}
         txt_会社名カナ = New TextBox With {.MaxLength = 50}
@@ -78,28 +78,28 @@ Partial Class frmYKU0001_会社登録
         Add_項目(grp_有給, "時間", num_所定労働分, 0, 153, 50)
         Add_項目(grp_有給, "分", Nothing, 0, 153, 0)
 
-        grp_その他 = New GroupBox With {.Text = "その他", .Location = New Point(10, 400), .Size = New Size(600, 215)}
+        grp_その他 = New GroupBox With {.Text = "その他", .Location = New Point(10, 400), .Size = New Size(600, 230)}
         chk_PASS管理 = New CheckBox With {.Text = "起動時にパスワードを確認する"}
         txt_PASS = New TextBox With {.MaxLength = 20, .PasswordChar = "*"c}
         chk_自動BKUP = New CheckBox With {.Text = "終了時に自動でバックアップする"}
         txt_BKUP_Folder1 = New TextBox
         txt_BKUP_Folder2 = New TextBox
         txt_BKUP_Folder3 = New TextBox
-        btn_参照1 = New Button With {.Text = "参照", .Height = 26}
-        btn_参照2 = New Button With {.Text = "参照", .Height = 26}
-        btn_参照3 = New Button With {.Text = "参照", .Height = 26}
+        btn_参照1 = New Button With {.Text = "参照", .Height = 30}
+        btn_参照2 = New Button With {.Text = "参照", .Height = 30}
+        btn_参照3 = New Button With {.Text = "参照", .Height = 30}
         Add_項目(grp_その他, "パスワード管理", chk_PASS管理, 10, 25, 260)
         Add_項目(grp_その他, "パスワード", txt_PASS, 10, 55, 200)
         Add_項目(grp_その他, "自動バックアップ", chk_自動BKUP, 10, 90, 300)
         Add_項目(grp_その他, "バックアップ先1", txt_BKUP_Folder1, 10, 120, 340)
-        Add_項目(grp_その他, "", btn_参照1, 0, 119, 60)
-        Add_項目(grp_その他, "バックアップ先2", txt_BKUP_Folder2, 10, 150, 340)
-        Add_項目(grp_その他, "", btn_参照2, 0, 149, 60)
-        Add_項目(grp_その他, "バックアップ先3", txt_BKUP_Folder3, 10, 180, 340)
-        Add_項目(grp_その他, "", btn_参照3, 0, 179, 60)
+        Add_項目(grp_その他, "", btn_参照1, 0, 117, 60)
+        Add_項目(grp_その他, "バックアップ先2", txt_BKUP_Folder2, 10, 155, 340)
+        Add_項目(grp_その他, "", btn_参照2, 0, 152, 60)
+        Add_項目(grp_その他, "バックアップ先3", txt_BKUP_Folder3, 10, 190, 340)
+        Add_項目(grp_その他, "", btn_参照3, 0, 187, 60)
 
-        btn_登録 = New Button With {.Text = "登録", .Location = New Point(390, 625), .Size = New Size(105, 35)}
-        btn_閉じる = New Button With {.Text = "閉じる", .Location = New Point(505, 625), .Size = New Size(105, 35)}
+        btn_登録 = New Button With {.Text = "登録", .Location = New Point(390, 640), .Size = New Size(105, 35)}
+        btn_閉じる = New Button With {.Text = "閉じる", .Location = New Point(505, 640), .Size = New Size(105, 35)}
         Me.Controls.AddRange(New Control() {grp_有給, grp_その他, btn_登録, btn_閉じる})
         Me.CancelButton = btn_閉じる
         Me.ResumeLayout(False)
