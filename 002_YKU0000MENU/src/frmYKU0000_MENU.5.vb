@@ -232,7 +232,7 @@ Partial Public Class frmYKU0000_MENU
 #Region "ヘルプ・ライセンス"
     ''' <summary>The help and the advertisement are pages of the maker's web site, not to be had here.</summary>
     Private Sub btn_ヘルプ_Click(sender As Object, e As EventArgs) Handles btn_ヘルプ.Click, pic_画像.Click
-        MsgBox("このページ（" & If(sender Is pic_画像, "お知らせ", "ヘルプ") & "）はインターネット上にあるため、ここでは開けません。",
+        MsgBox("このページ（" & If(sender Is pic_画像, "広告", "ヘルプ") & "）はインターネット上にあるため、ここでは開けません。",
                MsgBoxStyle.Information, "確認")
     End Sub
 
