@@ -172,6 +172,20 @@ Partial Public Class frmYKU0000_MENU
                "「従業員入力」の各社員の「初期時」欄で設定してください。", MsgBoxStyle.Information, "導入時設定")
     End Sub
 
+    ''' <summary>有給一括入力: the same leave for several employees; the list is read again after it.</summary>
+    Private Sub btn_有給入力_Click(sender As Object, e As EventArgs) Handles btn_有給入力.Click
+        Dim frm As New frmYKU0016_有給一括入力
+        With frm
+            .ConectionString = m_Local.strConnectionString
+            .会社CD = m_Local.int会社CD
+            .システム日付 = m_Local.dteシステム日付
+            If .ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Call Set_Data()
+            End If
+        End With
+        frm.Dispose()
+    End Sub
+
     Private Sub btn_bkup_Click(sender As Object, e As EventArgs) Handles btn_bkup.Click
         Dim lstFolder As New List(Of String)
         Dim cls会社 As New cls_YKU会社

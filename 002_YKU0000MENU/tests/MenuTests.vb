@@ -217,6 +217,44 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub BulkInput_WritesOneUsageRowPerPickedEmployee()
+        Using db As New TestDb
+            Add社員と有給(db)
+            db.Add社員(3, 20240401, 5, 8, 0)
+            db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給付与方法_1日=1, 有給付与方法_半日=1")
+            Dim forms As New List(Of String)
+            MenuDriver.RunAnswering(
+                Sub()
+                    Using frm As New frmYKU0016_有給一括入力
+                        frm.ConectionString = db.ConnectionString
+                        frm.会社CD = 1
+                        frm.システム日付 = #3/10/2025#
+                        MenuDriver.CallOn(frm, "frmYKU0016_有給一括入力_Load", frm, EventArgs.Empty)
+                        MenuDriver.CallOn(frm, "btn_社員選択_Click", Nothing, EventArgs.Empty)
+                        Assert.Equal(2, frm.lst_社員.Items.Count)
+                        frm.cmb_有給種別.SelectedIndex = 1                    ' 半日
+                        MenuDriver.CallOn(frm, "btn_登録_Click", Nothing, EventArgs.Empty)
+                        Assert.Equal(DialogResult.OK, frm.DialogResult)
+                    End Using
+                End Sub,
+                Function(frm)
+                    forms.Add(frm.Text)
+                    Dim sel = TryCast(frm, frmYKU0009_社員選択)
+                    If sel Is Nothing Then Return MenuDriver.Close(frm)
+                    For Each r As DataGridViewRow In sel.dgv_社員選択.Rows      ' all but 2
+                        If Not r.IsNewRow Then r.Cells(0).Value = (CInt(r.Cells(1).Value) <> 2)
+                    Next
+                    sel.btn_確定.PerformClick()
+                    Return True
+                End Function)
+            Assert.Equal(2, forms.Count)
+            Dim rows = db.ICF.GetQueryDataSet("SELECT * FROM D_10_有給情報 WHERE 日付=20250310 ORDER BY 社員No", "t_Tmp").Tables(0).Rows
+            Assert.Equal({"1:3:12:0.5:0:山田", "3:3:12:0.5:0:山田"},
+                         From r As DataRow In rows Select String.Join(":", r("社員No"), r("DATA区分"), r("有給種別CD"), r("使用日数"), r("使用時間数"), r("氏名")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Upgrade_AddsWhatAnOlderDatabaseLacks()
         TestDb.Run(Sub()
                        Using db As New TestDb
