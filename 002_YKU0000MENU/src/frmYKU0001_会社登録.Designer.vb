@@ -8,8 +8,8 @@ Partial Class frmYKU0001_会社登録
     Friend WithEvents txt_代表者名 As TextBox
     Friend WithEvents txt_TEL As TextBox
     Friend WithEvents grp_有給 As GroupBox
-    Friend WithEvents cmb_有給取得条件 As ComboBox
-    Friend WithEvents cmb_有給付与条件 As ComboBox
+    Friend WithEvents cmb_有給取得条件 As GrapeCity.Win.Input.Interop.ClassicComboBox
+    Friend WithEvents cmb_有給付与条件 As GrapeCity.Win.Input.Interop.ClassicComboBox
     Friend WithEvents num_一斉付与月 As NumericUpDown
     Friend WithEvents num_一斉付与日 As NumericUpDown
     Friend WithEvents chk_付与方法_1日 As CheckBox
@@ -55,9 +55,9 @@ Partial Class frmYKU0001_会社登録
         Add_項目(Me, "TEL", txt_TEL, 10, 165, 160)
 
         grp_有給 = New GroupBox With {.Text = "有給の設定", .Location = New Point(10, 200), .Size = New Size(600, 190)}
-        cmb_有給取得条件 = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+        cmb_有給取得条件 = New GrapeCity.Win.Input.Interop.ClassicComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
         cmb_有給取得条件.Items.AddRange(New Object() {"本年の付与分から使う", "繰越分から使う"})
-        cmb_有給付与条件 = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+        cmb_有給付与条件 = New GrapeCity.Win.Input.Interop.ClassicComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
         cmb_有給付与条件.Items.AddRange(New Object() {"入社日基準", "初年度基準（一斉付与）", "翌年度基準（一斉付与）"})
         num_一斉付与月 = New NumericUpDown With {.Minimum = 1, .Maximum = 12, .Value = 4}
         num_一斉付与日 = New NumericUpDown With {.Minimum = 1, .Maximum = 31, .Value = 1}

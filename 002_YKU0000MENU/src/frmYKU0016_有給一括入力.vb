@@ -15,7 +15,7 @@ Public Class frmYKU0016_有給一括入力
     Private m_Local As STRUCT_LOCAL
     Private m_clsICF As New cls_PelnotraCommonFunction
     Friend WithEvents dte_日付 As New DateTimePicker
-    Friend WithEvents cmb_有給種別 As New ComboBox
+    Friend WithEvents cmb_有給種別 As New GrapeCity.Win.Input.Interop.ClassicComboBox
     Friend WithEvents lst_社員 As New ListBox
     Friend WithEvents btn_社員選択 As New Button
     Friend WithEvents btn_登録 As New Button
