@@ -32,26 +32,35 @@ Public Class EmpFormTests
 
     ''' <summary>
     ''' Answers the next modal box (MsgBox, InputBox) from a watcher thread: types strText into its
-    ''' text box, if given, and presses its first button (Yes / OK). The returned function waits for
-    ''' that and gives the box's title, "" when none opened within 10 s.
+    ''' text box, if given, and presses its first button (Yes / OK).
     ''' </summary>
     Private Shared Function Answer(Optional strText As String = Nothing) As Func(Of String)
+        Return Answer(Sub(box)
+                          If strText IsNot Nothing Then box.Controls.OfType(Of TextBox)().First().Text = strText
+                          box.Controls.OfType(Of Button)().First().PerformClick()
+                      End Sub)
+    End Function
+
+    ''' <summary>
+    ''' Runs act on the next modal form the code under test opens, on that form's thread, from a
+    ''' watcher thread; forms already open (left by other tests) are let be. The returned function
+    ''' waits for that and gives the form's title, "" when none opened within 10 s.
+    ''' </summary>
+    Private Shared Function Answer(act As Action(Of Form)) As Func(Of String)
         Dim strTitle As String = ""
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Threading.Thread(
             Sub()
                 For i As Integer = 1 To 100
                     Threading.Thread.Sleep(100)
                     Dim box As Form = Nothing
                     Try
-                        box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                        box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not before.Contains(f))
                     Catch ex As InvalidOperationException
                     End Try
                     If box Is Nothing Then Continue For
                     strTitle = box.Text
-                    box.BeginInvoke(Sub()
-                                        If strText IsNot Nothing Then box.Controls.OfType(Of TextBox)().First().Text = strText
-                                        box.Controls.OfType(Of Button)().First().PerformClick()
-                                    End Sub)
+                    box.BeginInvoke(Sub() act(box))
                     Exit For
                 Next
             End Sub)
@@ -93,14 +102,11 @@ Public Class EmpFormTests
                                Assert.Equal(1, frm.dgv_従業員.Rows.Count)
                                Assert.Equal(4D, Ctl(Of Number)(frm, "txt_社員番号").Value)
                            End Using
-                           ' The balance the menu shows: 5 carried, 14 - 3 of this year.
-                           Dim cls As New cls_有給管理
-                           cls.ConnectionString = db.ConnectionString
-                           cls.会社CD = 1
-                           cls.社員No = 3
-                           Dim 前年 As Decimal, 本年 As Decimal, 時間 As Decimal
-                           Assert.True(cls.Get_指定日残(20240601, 前年, 本年, 時間, False))
-                           Assert.Equal({5D, 11D}, {前年, 本年})
+                           ' The menu's list: the grant date, 14 days, 5 carried and 5 + 14 - 3 left.
+                           Using m As New MenuDriver(db, #6/1/2024#)
+                               m.Call("Set_Data")
+                               Assert.Equal({"3", "佐藤", "23/10/01", "14", "5", "16"}, {m.Cell(0, 2), m.Cell(0, 3), m.Cell(0, 7), m.Cell(0, 8), m.Cell(0, 9), m.Cell(0, 56)})
+                           End Using
                        End Using
                    End Sub)
     End Sub
@@ -155,6 +161,7 @@ Public Class EmpFormTests
                            db.Add会社(1)
                            db.Add社員(1, 20200401, 5, 8, 0)
                            db.Add社員(2, 20210401, 5, 8, 0)
+                           db.ICF.ExecQuery("UPDATE M_09_社員 SET 最新付与日=20231001")
                            Using frm = Open(db, 2)
                                Assert.Equal(2, frm.dgv_従業員.Rows.Count)
                                Dim box = Answer()
@@ -163,10 +170,35 @@ Public Class EmpFormTests
                                Assert.Equal(1, frm.dgv_従業員.Rows.Count)
                                Assert.Equal(1, CInt(frm.dgv_従業員.Rows(0).Cells(0).Value))
                            End Using
-                           Dim emp As New cls_従業員
-                           emp.ConnectionString = db.ConnectionString
-                           emp.会社CD = 1
-                           Assert.False(emp.Read(2))
+                           Using m As New MenuDriver(db, #6/1/2024#)
+                               m.Call("Set_Data")
+                               Assert.Equal(1, m.Menu.spd_Info.ActiveSheet.RowCount)
+                           End Using
+                       End Using
+                   End Sub)
+    End Sub
+
+    ''' <summary>The menu's 従業員入力 opens the form on the menu's database, company and date.</summary>
+    <Fact>
+    Public Sub Menu_従業員入力_OpensTheFormOnTheMenusData()
+        TestDb.Run(Sub()
+                       Using db As New TestDb
+                           db.Add会社(1)
+                           db.Add社員(1, 20200401, 5, 8, 0)
+                           Dim intRows As Integer, str前回 As String = ""
+                           Dim opened = Answer(Sub(frm)
+                                                   Dim emp = CType(frm, frmYKU9100_従業員入力)
+                                                   intRows = emp.dgv_従業員.Rows.Count
+                                                   Fill(emp, 2, "佐藤", 20200401)
+                                                   str前回 = Ctl(Of Label)(emp, "lbl_前回付与日2").Text
+                                                   emp.btn_入力取消.PerformClick()
+                                                   emp.Close()
+                                               End Sub)
+                           Using m As New MenuDriver(db, #6/1/2024#)
+                               m.Call("btn_従業員入力_Click", Nothing, EventArgs.Empty)
+                           End Using
+                           Assert.StartsWith("従業員入力", opened())
+                           Assert.Equal({1, "2023/10/01"}, {CObj(intRows), str前回})
                        End Using
                    End Sub)
     End Sub
