@@ -97,7 +97,26 @@ Partial Public Class frmYKU0015_個別有給入力
     ''' </summary>
     Private m_Local As STRUCT_LOCAL
     Private m_clsICF As cls_PelnotraCommonFunction
-    Private m_cls有給 As cls_有給管理2
+    Private m_cls有給 As cls_有給管理
     Private m_cls会社 As cls_YKU会社
+
+    Public Sub New()
+        m_clsICF = New cls_PelnotraCommonFunction
+        m_cls有給 = New cls_有給管理
+        m_cls会社 = New cls_YKU会社
+        InitializeComponent()
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 
 End Class
