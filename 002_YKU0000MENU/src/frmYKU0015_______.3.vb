@@ -95,8 +95,10 @@ Partial Public Class frmYKU0015_個別有給入力
             MsgBox("社員を選択してください", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "確認")
             Exit Sub
         End If
-        Call Save_有給()
-        Call Set_カレンダー(m_Local.dte表示年月)
+        ' Refused marks stay on screen to be corrected.
+        If Save_有給() Then
+            Call Set_カレンダー(m_Local.dte表示年月)
+        End If
     End Sub
 
     ''' <summary>登録していない印を捨て、表示中の月を読み直す</summary>

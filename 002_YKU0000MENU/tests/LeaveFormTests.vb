@@ -124,11 +124,12 @@ Public Class LeaveFormTests
                     frm.cmb_Day10.SelectedItem = "1日"
                     frm.btn_登録.PerformClick()
                     Assert.Equal(0, intBoxes)
-                    ' One hour more is over: refused, and the two days stay as they were.
+                    ' One hour more is over: refused, the two days stay as they were and the
+                    ' marks on screen to be corrected.
                     frm.cmb_Day11.SelectedItem = "1H"
                     frm.btn_登録.PerformClick()
                     Assert.Equal(1, intBoxes)
-                    Assert.Equal({"", "0日"}, {frm.cmb_Day11.Text, frm.lbl_有給残日数.Text})
+                    Assert.Equal({"1H", "0日"}, {frm.cmb_Day11.Text, frm.lbl_有給残日数.Text})
                     frm.Close()
                 End Sub,
                 Function(f)

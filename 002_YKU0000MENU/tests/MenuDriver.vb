@@ -85,7 +85,11 @@ Friend NotInheritable Class MenuDriver
                                       End Sub)
         t.IsBackground = True
         t.Start()
+        ' Forms left open by an earlier body whose thread was aborted are not answered.
         Dim seen As New HashSet(Of Form)
+        SyncLock Application.OpenForms
+            seen.UnionWith(Application.OpenForms.Cast(Of Form))
+        End SyncLock
         Dim dteEnd As Date = Now.AddSeconds(30)
         Do Until t.Join(100)
             Assert.True(Now < dteEnd, "blocked: a dialog is open")
