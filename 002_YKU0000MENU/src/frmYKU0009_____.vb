@@ -31,7 +31,7 @@ Public Class frmYKU0009_社員選択
         Dim blnDataLoad As Boolean                           ' データロードフラグ
         Dim int表示Mode As EN_表示MODE
         Dim int指定社員No As Integer
-        Dim enm起動 As cls_認証2014.EN_起動MODE
+        Dim enm起動 As cls_YKU会社.EN_起動MODE
         Dim ds選択 As DataSet
         Dim int抽出年月 As Integer
         Dim str選択 As String

@@ -1,4 +1,3 @@
 Partial Public Class rptYKU0810_有給管理簿_個人
     Inherits GrapeCity.ActiveReports.SectionReport
-    Private Property Line As GrapeCity.ActiveReports.SectionReportModel.Line
 End Class

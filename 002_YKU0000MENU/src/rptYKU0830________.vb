@@ -345,7 +345,7 @@ Public Class rptYKU0830_有給未消化一覧
         ' Both ends are inclusive, so leave taken on the grant date itself counts.
         strSQL &= " AND 日付>=" & CStr(int開始日付)
         strSQL &= " AND 日付<=" & CStr(int終了日付)
-        strSQL &= " AND DATA区分 IN(" & CStr(cls_YKU.EN_有給DATA区分CD.e当年使用) & "," & CStr(cls_YKU.EN_有給DATA区分CD.e有給消化) & "," & CStr(cls_YKU.EN_有給DATA区分CD.e有給消化時間) & ")"
+        strSQL &= " AND DATA区分 IN(" & CStr(cls_YKU.EN_有給DATA区分CD.e初期DATA) & "," & CStr(cls_YKU.EN_有給DATA区分CD.e有給利用DATA) & "," & CStr(cls_YKU.EN_有給DATA区分CD.e有給利用DATA) & ")"
         strSQL &= " AND 社員No=" & CStr(int社員No)
         strSQL &= " AND 削除済FLG=0"
         '合計に使用
@@ -425,7 +425,7 @@ Public Class rptYKU0830_有給未消化一覧
         strSQL &= " WHERE "
         strSQL &= " 会社CD=" & CStr(m_Local.int会社CD)
         strSQL &= " AND 日付<=" & dteBASE.ToString("yyyyMMdd")
-        strSQL &= " AND DATA区分=" & CStr(cls_YKU.EN_有給DATA区分CD.e繰越残作成)
+        strSQL &= " AND DATA区分=" & CStr(cls_YKU.EN_有給DATA区分CD.e付与DATA)
         strSQL &= " AND 社員No=" & dRow("社員No")
         strSQL &= " "
         strSQL &= " ORDER BY "
