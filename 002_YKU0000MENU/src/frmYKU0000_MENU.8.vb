@@ -20,7 +20,7 @@ Partial Public Class frmYKU0000_MENU
         If str選択社員 = "" Then Exit Sub
 
         Select Case MsgBox("有給管理簿の様式を選んでください。" & vbNewLine & vbNewLine &
-                           "はい：年間（12ヶ月×31日を1枚に）" & vbNewLine & "いいえ：月別（1ヶ月1行）",
+                           "はい（Yes）：年間（12ヶ月×31日を1枚に）" & vbNewLine & "いいえ（No）：月別（1ヶ月1行）",
                            MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "印刷")
             Case MsgBoxResult.Yes
                 Dim rpt As New rptYKU0810_有給管理簿_個人
