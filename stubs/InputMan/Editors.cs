@@ -6,8 +6,18 @@ using System.Windows.Forms;
 
 namespace GrapeCity.Win.Editors
 {
-    /// <summary>Combo box (SelectedIndexChanged as Windows Forms raises it).</summary>
-    public class GcComboBox : ComboBox { }
+    /// <summary>Combo box (SelectedIndexChanged as Windows Forms raises it). Its items are drawn as
+    /// ClassicComboBox draws them: Mono draws no text in an item line shorter than the Japanese font.</summary>
+    public class GcComboBox : ComboBox
+    {
+        public GcComboBox() { DrawMode = DrawMode.OwnerDrawFixed; }
+
+        protected override void OnDrawItem(DrawItemEventArgs e)
+        {
+            GrapeCity.Win.Input.Interop.ClassicComboBox.DrawItem(this, e);
+            base.OnDrawItem(e);
+        }
+    }
 
     /// <summary>Date box.</summary>
     public class GcDate : DateTimePicker { }

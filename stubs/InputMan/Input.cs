@@ -148,13 +148,19 @@ namespace GrapeCity.Win.Input.Interop
 
         protected override void OnDrawItem(DrawItemEventArgs e)
         {
-            e.DrawBackground();
-            if (e.Index >= 0 && e.Index < Items.Count)
-                using (var sf = new StringFormat { LineAlignment = StringAlignment.Center, FormatFlags = StringFormatFlags.NoWrap })
-                using (var b = new SolidBrush((e.State & DrawItemState.Selected) != 0 ? SystemColors.HighlightText : Enabled ? ForeColor : SystemColors.GrayText))
-                    e.Graphics.DrawString(GetItemText(Items[e.Index]), Font, b, e.Bounds, sf);
-            e.DrawFocusRectangle();
+            DrawItem(this, e);
             base.OnDrawItem(e);
+        }
+
+        /// <summary>Draws item e.Index of combo c (also GrapeCity.Win.Editors.GcComboBox's items).</summary>
+        internal static void DrawItem(ComboBox c, DrawItemEventArgs e)
+        {
+            e.DrawBackground();
+            if (e.Index >= 0 && e.Index < c.Items.Count)
+                using (var sf = new StringFormat { LineAlignment = StringAlignment.Center, FormatFlags = StringFormatFlags.NoWrap })
+                using (var b = new SolidBrush((e.State & DrawItemState.Selected) != 0 ? SystemColors.HighlightText : c.Enabled ? c.ForeColor : SystemColors.GrayText))
+                    e.Graphics.DrawString(c.GetItemText(c.Items[e.Index]), c.Font, b, e.Bounds, sf);
+            e.DrawFocusRectangle();
         }
 
         public new object SelectedValue
