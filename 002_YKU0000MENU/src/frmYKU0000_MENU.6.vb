@@ -1,4 +1,4 @@
-''' <summary>メニューの従業員入力ボタン: frmYKU9100 を開き、閉じたら一覧を更新する。</summary>
+''' <summary>メニューの従業員入力ボタン: frmYKU9100 を開き、閉じたら部署名のリストと一覧を更新する。</summary>
 Partial Public Class frmYKU0000_MENU
 
     Private Sub btn_従業員入力_Click(sender As Object, e As EventArgs) Handles btn_従業員入力.Click
@@ -12,6 +12,10 @@ Partial Public Class frmYKU0000_MENU
             .ShowDialog(Me)
         End With
         frm.Dispose()
+        ' 従業員入力で部署が増減していることがあるので、部署名のリストも読み直す
+        m_Local.bln一覧更新停止 = True
+        Call Set_部署()
+        m_Local.bln一覧更新停止 = False
         btn_更新.PerformClick()
     End Sub
 End Class
