@@ -513,7 +513,7 @@ Partial Class frmYKU9100_従業員入力
         Me.dgv_従業員.Name = "dgv_従業員"
         Me.dgv_従業員.ReadOnly = True
         Me.dgv_従業員.RowHeadersVisible = False
-        Me.dgv_従業員.RowTemplate.Height = 21
+        Me.dgv_従業員.RowTemplate.Height = 22
         Me.dgv_従業員.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         '
         'No
