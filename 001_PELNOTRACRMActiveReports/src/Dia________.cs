@@ -277,6 +277,9 @@ namespace PELNOTRA.CRM.ActiveReports
 		{
 			m_doc.Print(true, true, false);
 		}
+		// Mono (seen without a window manager) does not give the keys back to the preview when the
+		// print dialog closes, so F8/F12 would reach nothing: take the focus back.
+		Focus();
 	}
 	#endregion
 
