@@ -204,7 +204,24 @@ namespace DataDynamics.ActiveReports.Document
 				Font font = new Font(m_style.Family, px, m_style.FontStyle, GraphicsUnit.Pixel);
 				try
 				{
-					while (m_shrink && px > 2f && g.MeasureString(Text, font, PointF.Empty, sf).Width > r.Width)
+					// The Windows fonts' line is 1 em, the Noto line 1.45 em: a box made for one line
+					// (under 2 em) is grown to hold the line, and its text stays on that line rather
+					// than wrapping out of sight; where the Windows font's narrower punctuation would
+					// have fitted and Noto's does not quite, the text is made smaller to fit.
+					bool shrink = m_shrink;
+					float line = font.GetHeight(g);
+					if (r.Height < 2 * px && Text.IndexOf('\n') < 0)
+					{
+						if (r.Height < line)
+						{
+							float grow = line - r.Height;
+							r.Y -= m_style.VAlign == StringAlignment.Far ? grow : m_style.VAlign == StringAlignment.Center ? grow / 2 : 0;
+							r.Height = line;
+						}
+						sf.FormatFlags |= StringFormatFlags.NoWrap;
+						shrink |= m_style.Wrap;
+					}
+					while (shrink && px > 2f && g.MeasureString(Text, font, PointF.Empty, sf).Width > r.Width)
 					{
 						font.Dispose();
 						px *= 0.9f;
