@@ -1,6 +1,6 @@
 // Stand-in for GrapeCity InputMan's editors (GrapeCity.Win.Editors: GcComboBox, GcDate,
 // GcShortcut, DropDownButton) and its balloon tip (GrapeCity.Win.Components.GcBalloonTip).
-// frmYKU0015 only declares these so far; they are the matching Windows Forms controls.
+// frmYKU0015 uses these; they are the matching Windows Forms controls.
 using System.ComponentModel;
 using System.Windows.Forms;
 
