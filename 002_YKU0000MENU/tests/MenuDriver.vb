@@ -67,6 +67,8 @@ Friend NotInheritable Class MenuDriver
         Return Menu.spd_Info.ActiveSheet.GetText(intRow, intCol)
     End Function
 
+    Private Shared ReadOnly s_fldLoaded As FieldInfo = GetType(Form).GetField("is_loaded", FLAGS)
+
     ''' <summary>
     ''' Runs body on a background thread while this thread answers each form the body opens (a
     ''' modal dialog or message box) with answer, on the form's own thread. answer returns False to stop
@@ -98,9 +100,16 @@ Friend NotInheritable Class MenuDriver
                 forms = Application.OpenForms.Cast(Of Form).ToArray
             End SyncLock
             For Each frm As Form In forms
-                If frm.Visible AndAlso frm.Modal AndAlso seen.Add(frm) Then
+                If frm.Visible AndAlso frm.Modal AndAlso seen.Contains(frm) = False Then
+                    ' Mono shows a modal form before its Load, and runs this call when Load lets
+                    ' messages through: a form is answered once its Load is done (Mono's is_loaded).
                     Dim blnGoOn As Boolean = True
-                    frm.Invoke(New MethodInvoker(Sub() blnGoOn = answer(frm)))
+                    Dim blnLoaded As Boolean = True
+                    frm.Invoke(New MethodInvoker(Sub()
+                                                     blnLoaded = s_fldLoaded Is Nothing OrElse CBool(s_fldLoaded.GetValue(frm))
+                                                     If blnLoaded Then blnGoOn = answer(frm)
+                                                 End Sub))
+                    If blnLoaded Then seen.Add(frm)
                     If blnGoOn = False Then
                         t.Abort()
                         t.Join(10000)
