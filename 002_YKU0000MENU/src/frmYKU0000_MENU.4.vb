@@ -226,6 +226,7 @@ Partial Public Class frmYKU0000_MENU
 
     Private Function Set_Data() As Boolean
         Set_Data = False
+        Call Set_自動付与()
 
         Dim SQLstring As String
 

@@ -67,6 +67,37 @@ Partial Public Class frmYKU0000_MENU
         Call btn_更新_Click(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' 自動付与: an employee whose 次回付与日 has come by the system date, and who has not left before it,
+    ''' gets that grant through cls_有給管理.Create_付与DATA, which moves 最新付与日 and 次回付与日 on.
+    ''' </summary>
+    Private Sub Set_自動付与()
+        Dim int基準日 As Integer = CInt(m_Local.dteシステム日付.ToString("yyyyMMdd"))
+        Dim strSQL As String = "SELECT 社員No,氏名,次回付与日,退職日付 FROM M_09_社員" &
+            " WHERE 会社CD=? AND 有効FLG=0 AND 削除済FLG=0 AND 次回付与日>0 AND 次回付与日<=?"
+        For Each dr As DataRow In m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, int基準日).Tables(0).Rows
+            Dim int付与日 As Integer = CInt(dr("次回付与日"))
+            Dim int退職日 As Integer = CInt(dr("退職日付"))
+            Do While int付与日 <= int基準日 AndAlso (int退職日 = 0 OrElse int付与日 <= int退職日)
+                Dim cls As New cls_有給管理
+                With cls
+                    .ConnectionString = m_Local.strConnectionString
+                    .会社CD = m_Local.int会社CD
+                    .社員No = CInt(dr("社員No"))
+                    .氏名 = dr("氏名").ToString
+                    .最終付与日 = int付与日
+                    .システム日付 = CDate(Format(int付与日, "0000/00/00"))
+                    If .Create_付与DATA() = False Then Exit Do
+                End With
+                ' The next grant after this one, as Create_付与DATA has written it.
+                Dim int次回 As Integer = CInt(m_clsICF.GetQueryDataSet("SELECT 次回付与日 FROM M_09_社員 WHERE 会社CD=? AND 社員No=?",
+                                                 "t_Tmp", m_Local.int会社CD, dr("社員No")).Tables(0).Rows(0)("次回付与日"))
+                If int次回 <= int付与日 Then Exit Do
+                int付与日 = int次回
+            Loop
+        Next
+    End Sub
+
     ''' <summary>氏名検索は Enter で</summary>
     Private Sub txt_KEY_KeyDown(sender As Object, e As KeyEventArgs) Handles txt_KEY.KeyDown
         If e.KeyCode = Keys.Enter Then

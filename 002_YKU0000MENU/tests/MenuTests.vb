@@ -42,6 +42,26 @@ Public Class MenuTests
                    End Sub)
     End Sub
 
+    ''' <summary>The grant whose date has come is made before the list is read; not for one who left before it.</summary>
+    <Fact>
+    Public Sub List_GrantsWhenTheNextGrantDateHasCome()
+        TestDb.Run(Sub()
+                       Using db As New TestDb
+                           Add社員と有給(db)
+                           db.ICF.ExecQuery("UPDATE M_09_社員 SET 次回付与日=20251001")
+                           db.ICF.ExecQuery("UPDATE M_09_社員 SET 退職日付=20250930 WHERE 社員No=2")
+                           Using m As New MenuDriver(db, #10/15/2025#)
+                               m.Call("Set_Data")
+                               ' 山田's third grant: 12 days; 11 less 1.5 days and 5 h (one 7 h day borrowed) carried.
+                               Assert.Equal({"25/10/01", "12", "8.5", "2"}, {m.Cell(0, 7), m.Cell(0, 8), m.Cell(0, 9), m.Cell(0, 10)})
+                           End Using
+                           Dim t = db.ICF.GetQueryDataSet("SELECT 最新付与日,次回付与日 FROM M_09_社員 ORDER BY 社員No", "t_Tmp").Tables(0)
+                           Assert.Equal({20251001, 20261001, 20241001, 20251001},
+                                        {CInt(t.Rows(0)(0)), CInt(t.Rows(0)(1)), CInt(t.Rows(1)(0)), CInt(t.Rows(1)(1))})
+                       End Using
+                   End Sub)
+    End Sub
+
     <Fact>
     Public Sub List_FollowsTheFiltersAndOrder()
         TestDb.Run(Sub()
