@@ -1,9 +1,0 @@
-Imports GrapeCity.ActiveReports
-Imports GrapeCity.ActiveReports.Document.Section
-Imports GrapeCity.ActiveReports.SectionReportModel
-Imports System.Drawing.Printing
-
-Partial Public Class rptYKU0810_有給管理簿_個人
-    Inherits GrapeCity.ActiveReports.SectionReport
-
-End Class
