@@ -215,6 +215,29 @@ Public Class cls_有給管理
     End Sub
 
     ''' <summary>
+    ''' Writes one usage row (有給利用DATA) of 社員No on int日付 with 連番 (1 when not set): 1日 and 半日 go
+    ''' to 使用日数, 1H to 7H to 使用時間数.
+    ''' </summary>
+    Public Sub Create_有給利用DATA(ByVal int日付 As Integer, ByVal int有給種別CD As cls_YKU.EN_有給種別CD)
+        Dim dec使用日数 As Decimal = 0
+        Dim dec使用時間数 As Decimal = 0
+        Select Case int有給種別CD
+            Case cls_YKU.EN_有給種別CD.e1日
+                dec使用日数 = 1
+            Case cls_YKU.EN_有給種別CD.e半日
+                dec使用日数 = 0.5D
+            Case cls_YKU.EN_有給種別CD.e1H To cls_YKU.EN_有給種別CD.e7H
+                dec使用時間数 = int有給種別CD
+        End Select
+        If m_Local.int連番 = 0 Then m_Local.int連番 = 1
+        m_clsICF.ExecQuery("INSERT INTO D_10_有給情報 (会社CD,日付,DATA区分,社員No,連番,氏名,有給種別CD,使用日数,使用時間数," &
+                           "削除済FLG,登録日,更新日,更新時間) VALUES (?,?,?,?,?,?,?,?,?,0,?,?,?)",
+                           m_Local.int会社CD, int日付, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), m_Local.int社員No, m_Local.int連番,
+                           m_Local.str氏名 & "", CInt(int有給種別CD), dec使用日数, dec使用時間数,
+                           CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("HHmmss")))
+    End Sub
+
+    ''' <summary>
     ''' Returns True when any row matches. A 日付 of 0 drops the date condition.
     ''' </summary>
     Private Function isData(ByVal int有給DATA区分CD As cls_YKU.EN_有給DATA区分CD, ByVal int連番 As Integer, ByVal int日付 As Integer) As Boolean

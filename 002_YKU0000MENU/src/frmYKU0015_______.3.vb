@@ -298,22 +298,8 @@ Partial Public Class frmYKU0015_個別有給入力
         Dim int終了 As Integer = Get_年月日(m_Local.dte表示年月.AddMonths(1).AddDays(-1))
         m_clsICF.ExecQuery("DELETE FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=?",
                            m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), int開始, int終了)
-        Dim strSQL As String = "INSERT INTO D_10_有給情報 (会社CD,日付,DATA区分,社員No,連番,氏名,有給種別CD,使用日数,使用時間数,削除済FLG,登録日,更新日,更新時間)"
-        strSQL &= " VALUES (?,?,?,?,1,?,?,?,?,0,?,?,?)"
         For Each dRow As DataRow In tbl.Rows
-            Dim int種別 As Integer = CInt(dRow("有給種別CD"))
-            Dim dbl日数 As Double = 0
-            Dim dbl時間 As Double = 0
-            Select Case int種別
-                Case cls_YKU.EN_有給種別CD.e1日
-                    dbl日数 = 1
-                Case cls_YKU.EN_有給種別CD.e半日
-                    dbl日数 = 0.5
-                Case Else
-                    dbl時間 = int種別                   'e1H～e7H は時間数
-            End Select
-            m_clsICF.ExecQuery(strSQL, m_Local.int会社CD, CInt(dRow("日付")), CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), m_Local.int社員No,
-                               m_Local.str氏名, int種別, dbl日数, dbl時間, CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("HHmmss")))
+            m_cls有給.Create_有給利用DATA(CInt(dRow("日付")), CInt(dRow("有給種別CD")))
         Next
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT 日付 FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>? AND 削除済FLG=0 ORDER BY 日付",

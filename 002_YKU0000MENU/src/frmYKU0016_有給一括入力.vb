@@ -125,20 +125,18 @@ Public Class frmYKU0016_有給一括入力
             Exit Sub
         End If
         Dim int種別 As cls_YKU.EN_有給種別CD = CType(cmb_有給種別.SelectedValue, cls_YKU.EN_有給種別CD)
-        Dim dec日数 As Decimal = If(int種別 = cls_YKU.EN_有給種別CD.e1日, 1D, If(int種別 = cls_YKU.EN_有給種別CD.e半日, 0.5D, 0D))
-        Dim dec時間 As Decimal = If(int種別 >= cls_YKU.EN_有給種別CD.e1H AndAlso int種別 <= cls_YKU.EN_有給種別CD.e7H, CDec(int種別), 0D)
         Dim int日付 As Integer = CInt(dte_日付.Value.ToString("yyyyMMdd"))
-        Dim int登録日 As Integer = CInt(Now.ToString("yyyyMMdd"))
-        Dim int時間 As Integer = CInt(Now.ToString("HHmmss"))
+        Dim cls有給 As New cls_有給管理
+        cls有給.ConnectionString = m_Local.strConnectionString
+        cls有給.会社CD = m_Local.int会社CD
         Try
             For Each dRow As DataRow In tbl.Rows
                 Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT MAX(連番) AS 最大値 FROM D_10_有給情報 WHERE 会社CD=? AND 日付=? AND DATA区分=? AND 社員No=?",
                                                              "t_Tmp", m_Local.int会社CD, int日付, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), dRow("社員No"))
-                Dim int連番 As Integer = CInt(Val(ds.Tables(0).Rows(0)("最大値").ToString)) + 1
-                m_clsICF.ExecQuery("INSERT INTO D_10_有給情報 (会社CD,日付,DATA区分,社員No,連番,氏名,有給種別CD,使用日数,使用時間数," &
-                                   "削除済FLG,登録日,更新日,更新時間) VALUES (?,?,?,?,?,?,?,?,?,0,?,?,?)",
-                                   m_Local.int会社CD, int日付, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), dRow("社員No"), int連番,
-                                   dRow("氏名").ToString, CInt(int種別), dec日数, dec時間, int登録日, int登録日, int時間)
+                cls有給.連番 = CInt(Val(ds.Tables(0).Rows(0)("最大値").ToString)) + 1
+                cls有給.社員No = CInt(dRow("社員No"))
+                cls有給.氏名 = dRow("氏名").ToString
+                cls有給.Create_有給利用DATA(int日付, int種別)
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "有給一括入力")
