@@ -63,7 +63,8 @@ Partial Public Class frmYKU0000_MENU
         End With
     End Sub
 
-    Private Sub Show_印刷プレビュー(rpt As GrapeCity.ActiveReports.SectionReport, blnNoPrintData As Boolean)
+    ''' <summary>The report run shown in the print library's preview (also frmYKU9100's 印刷), or a message when it has no data.</summary>
+    Friend Shared Sub Show_印刷プレビュー(rpt As GrapeCity.ActiveReports.SectionReport, blnNoPrintData As Boolean)
         If blnNoPrintData Then
             MsgBox("印刷するデータがありません。", MsgBoxStyle.Information, "確認")
             Exit Sub

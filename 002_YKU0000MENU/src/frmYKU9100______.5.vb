@@ -16,15 +16,8 @@ Partial Public Class frmYKU9100_従業員入力
             .選択社員 = CStr(int社員No)
             .システム日付 = m_Local.dteシステム日付
             .Run()
-            If .NoPrintData Then
-                MsgBox("印刷するデータがありません。", MsgBoxStyle.Information, "確認")
-                Exit Sub
-            End If
+            Call frmYKU0000_MENU.Show_印刷プレビュー(rpt, .NoPrintData)
         End With
-        Dim fm As New AS_ActiveReports2016.Dia_印刷プレビュー
-        fm.Document = rpt.Document
-        fm.ShowDialog()
-        fm.Dispose()
     End Sub
 
 End Class
