@@ -68,7 +68,7 @@ Partial Public Class frmYKU0000_MENU
         Dim ary As String() =
         System.IO.Directory.GetFiles(strTo, "Holiday*.mdb")
         For Each f As String In ary
-            strHolidayMDB = strHolidayMDB + f + System.Environment.NewLine
+            strHolidayMDB = strHolidayMDB + f + vbNewLine
         Next
 
         Try

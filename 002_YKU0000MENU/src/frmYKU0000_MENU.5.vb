@@ -56,6 +56,13 @@ Partial Public Class frmYKU0000_MENU
         Call Set_Data()
     End Sub
 
+    ''' <summary>While Load runs, the filters it sets (Set_部署, Load_SrhData) neither save nor reload: Load reads the list at its end.</summary>
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        m_Local.bln一覧更新停止 = True
+        MyBase.OnLoad(e)
+        m_Local.bln一覧更新停止 = False
+    End Sub
+
     ''' <summary>部署・在職者/退職者・表示順を変えたら一覧を読み直す</summary>
     Private Sub 抽出条件_Changed(sender As Object, e As EventArgs) Handles cmb_部署.SelectedIndexChanged,
             rdo_絞込条件1.CheckedChanged, rdo_絞込条件2.CheckedChanged,

@@ -297,4 +297,59 @@ Public Class MenuTests
                        End Using
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' The program's own start (Form1_Load, Shown) in a folder whose pellalin\有給 holds db's file, each
+    ''' form it opens answered OK; body runs on the started menu, which is then closed (終了).
+    ''' </summary>
+    Private Shared Sub Start(db As TestDb, body As Action(Of frmYKU0000_MENU))
+        Dim strCwd As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = db.Folder
+        Try
+            Directory.CreateDirectory(Path.Combine(db.Folder, "pellalin", "有給"))
+            File.Copy(Path.Combine(db.Folder, "Holiday.mdb"), Path.Combine(db.Folder, "pellalin", "有給", "Holiday.mdb"), True)
+            MenuDriver.RunAnswering(Sub()
+                                        Using frm As New frmYKU0000_MENU
+                                            frm.Show()
+                                            body(frm)
+                                            frm.btn_終了.PerformClick()
+                                        End Using
+                                    End Sub, Function(frm) MenuDriver.Close(frm))
+        Finally
+            Environment.CurrentDirectory = strCwd
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Start_KeepsTheChosenOrder()
+        Using db As New TestDb
+            Add社員と有給(db)
+            Start(db, Sub(frm) frm.rdo_表示順2.Checked = True)
+            Start(db, Sub(frm)
+                          Assert.True(frm.rdo_表示順2.Checked)
+                          Assert.Equal({"2", "1"}, {frm.spd_Info.ActiveSheet.GetText(0, 2), frm.spd_Info.ActiveSheet.GetText(1, 2)})
+                      End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Close_AutomaticBackupLeavesOnlyTheNewOne()
+        Using db As New TestDb
+            Dim strTo As String = Path.Combine(db.Folder, "bk")
+            Directory.CreateDirectory(strTo)
+            db.Add会社(1)
+            db.ICF.ExecQuery("UPDATE M_01_会社 SET 自動BKUP区分CD=1, BKUP_Folder1=?", strTo)
+            For Each strOld In {"Holiday_2024_01_05_093000.mdb", "Holiday_2024_02_05_093000.mdb"}
+                File.WriteAllText(Path.Combine(strTo, strOld), "")
+            Next
+            TestDb.Run(Sub()
+                           Using m As New MenuDriver(db, Today)
+                               m.Call("frmSLY0000_MENU_FormClosing", m.Menu, New FormClosingEventArgs(CloseReason.UserClosing, False))
+                           End Using
+                       End Sub)
+            Dim files = Directory.GetFiles(strTo)
+            Assert.Single(files)
+            Assert.Equal(File.ReadAllBytes(Path.Combine(db.Folder, "Holiday.mdb")), File.ReadAllBytes(files(0)))
+        End Using
+    End Sub
 End Class
