@@ -38,6 +38,8 @@ namespace PELNOTRA.CRM.ActiveReports
 			cmb_プリンタ.SelectedIndexChanged += cmb_プリンタ_SelectedIndexChanged;
 			btn_プロパティ.Click += btn_プロパティ_Click;
 			rdo_ページ指定.CheckedChanged += (s, e) => num_開始.Enabled = num_終了.Enabled = rdo_ページ指定.Checked;
+			// The preview copies the range onto the document only for ページ指定: すべて sets it back here.
+			btn_印刷.Click += (s, e) => { if (rdo_すべて.Checked) ARDocument.Printer.PrinterSettings.PrintRange = PrintRange.AllPages; };
 		}
 
 		private void InitializeComponent()
@@ -135,6 +137,12 @@ namespace PELNOTRA.CRM.ActiveReports
 				num_部数.Value = Math.Max(1, Math.Min(999, (int)ps.Copies));
 				chk_部単位.Checked = ps.Collate;
 				chk_ファイルへ出力.Checked = ps.PrintToFile;
+				if (ps.PrintRange == PrintRange.SomePages)
+				{
+					rdo_ページ指定.Checked = true;
+					num_開始.Value = ps.FromPage;
+					num_終了.Value = ps.ToPage;
+				}
 			}
 		}
 

@@ -94,7 +94,7 @@ public class PreviewTests : IDisposable
 			{
 				dlg.rdo_ページ指定.Checked = true;
 				dlg.num_開始.Value = 2;
-				dlg.num_終了.Value = 3;
+				dlg.num_終了.Value = 2;
 				dlg.num_部数.Value = 2;
 				dlg.chk_部単位.Checked = false;
 				dlg.chk_ファイルへ出力.Checked = true;
@@ -105,11 +105,24 @@ public class PreviewTests : IDisposable
 			PrinterSettings ps = doc.Printer.PrinterSettings;
 			Assert.Equal(PrintRange.SomePages, ps.PrintRange);
 			Assert.Equal(2, ps.FromPage);
-			Assert.Equal(3, ps.ToPage);
+			Assert.Equal(2, ps.ToPage);
 			Assert.Equal(2, ps.Copies);
 			Assert.False(ps.Collate);
 			Assert.True(ps.PrintToFile);
-			Assert.Equal(new[] { "p002.png", "p002.png", "p003.png", "p003.png" }, PrintedPages());
+			Assert.Equal(new[] { "p002.png", "p002.png" }, PrintedPages());
+
+			// F8 again: Dia_Print shows the range the document holds, and すべて prints every page.
+			string shown = null;
+			OnDialog<Dia_Print>(dlg =>
+			{
+				shown = dlg.rdo_ページ指定.Checked + " " + dlg.num_開始.Value + "-" + dlg.num_終了.Value;
+				dlg.rdo_すべて.Checked = true;
+				dlg.num_部数.Value = 1;
+				dlg.btn_印刷.PerformClick();
+			});
+			Press(preview, Keys.F8);
+			Assert.Equal("True 2-2", shown);
+			Assert.Equal(new[] { "p001.png", "p002.png", "p003.png" }, PrintedPages().Skip(2));
 		}
 	}
 
