@@ -222,8 +222,11 @@ Partial Public Class frmYKU9100_従業員入力
         Dim int初回 As Integer = 0
         Dim int前回 As Integer = 0
         Dim int次回 As Integer = 0
-        m_cls有給.Set_付与日(Format(int入社日, "0000/00/00"), int初回, int前回, int次回)
         Dim int退職日 As Integer = Get_日付(cmb_退職日付_年, cmb_退職日付_月, cmb_退職日付_日)
+        '退職者の前回付与日は退職日付以前の最後の付与日
+        If int退職日 > 0 AndAlso int退職日 < CInt(m_Local.dteシステム日付.ToString("yyyyMMdd")) Then m_cls有給.システム日付 = CDate(Format(int退職日, "0000/00/00"))
+        m_cls有給.Set_付与日(Format(int入社日, "0000/00/00"), int初回, int前回, int次回)
+        m_cls有給.システム日付 = m_Local.dteシステム日付
         If int退職日 > 0 AndAlso int次回 > int退職日 Then
             int次回 = 0
             lbl_自動付与状態.Text = "退職のため次回の付与はありません"

@@ -178,6 +178,31 @@ Public Class EmpFormTests
                    End Sub)
     End Sub
 
+    ''' <summary>A leaver's last grant is the last grant date on or before leaving, and the menu makes none after it.</summary>
+    <Fact>
+    Public Sub 登録_Leaver_LastGrantBeforeLeaving()
+        TestDb.Run(Sub()
+                       Using db As New TestDb
+                           db.Add会社(1)
+                           db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給付与条件CD=2,有給一斉付与日=1001")   ' 初年度基準, 10月1日
+                           Using frm = Open(db)
+                               Fill(frm, 3, "佐藤", 20120516)
+                               For Each c In {("年", 2023), ("月", 3), ("日", 31)}
+                                   Ctl(Of ClassicComboBox)(frm, "cmb_退職日付_" & c.Item1).Value = c.Item2
+                               Next
+                               Assert.Equal({"2022/10/01", ""}, {Ctl(Of Label)(frm, "lbl_前回付与日1").Text, Ctl(Of Label)(frm, "lbl_次回付与日").Text})
+                               frm.btn_登録.PerformClick()
+                           End Using
+                           Using m As New MenuDriver(db, #6/1/2024#)
+                               m.Menu.rdo_絞込条件2.Checked = True
+                               m.Call("Set_Data")
+                               Assert.Equal({"3", "22/10/01", "20"}, {m.Cell(0, 2), m.Cell(0, 7), m.Cell(0, 8)})
+                           End Using
+                           Assert.Equal(0, Rows(db, "SELECT * FROM D_10_有給情報 WHERE 日付>20230331").Count)
+                       End Using
+                   End Sub)
+    End Sub
+
     ''' <summary>The menu's 従業員入力 opens the form on the menu's database, company and date.</summary>
     <Fact>
     Public Sub Menu_従業員入力_OpensTheFormOnTheMenusData()
