@@ -237,6 +237,74 @@ Public Class cls_有給管理
                            CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("yyyyMMdd")), CInt(Now.ToString("HHmmss")))
     End Sub
 
+    ''' <summary>Usage rows (日付, 有給種別CD) of 社員No in the month starting dte年月.</summary>
+    Public Function Get_有給利用DATA(ByVal dte年月 As Date) As DataTable
+        Dim strSQL As String = "SELECT 日付,有給種別CD FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=? ORDER BY 日付"
+        Return m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA),
+                                        CInt(dte年月.ToString("yyyyMMdd")), CInt(dte年月.AddMonths(1).AddDays(-1).ToString("yyyyMMdd"))).Tables(0)
+    End Function
+
+    ''' <summary>
+    ''' Writes tbl新 (日付, 有給種別CD) as the usage rows of 社員No in the month starting dte年月 in place of
+    ''' the month's earlier ones (有給個別入力, 有給一括入力). The balance at the month end is then taken by
+    ''' Get_指定日残; if it is below 0, or leave is marked with no grant to take it from, the earlier
+    ''' rows are put back. Hours need the employee's daily working time, which turns them into days.
+    ''' Returns "" once written, else why it was refused.
+    ''' </summary>
+    Public Function Save_有給利用DATA(ByVal dte年月 As Date, ByVal tbl新 As DataTable) As String
+        Dim tbl旧 As DataTable = Get_有給利用DATA(dte年月)
+        Dim cls従業員 As New cls_従業員
+        cls従業員.ConnectionString = m_Local.strConnectionString
+        cls従業員.会社CD = m_Local.int会社CD
+        cls従業員.Read(m_Local.int社員No)
+        If tbl新.Select("有給種別CD<=" & CInt(cls_YKU.EN_有給種別CD.e7H)).Length > 0 AndAlso cls従業員.日所定労働時間 = 0 Then
+            Return "日所定労働時間が設定されていないため、時間単位の有給は登録できません"
+        End If
+
+        Call Write_使用DATA(dte年月, tbl新)
+        Dim dte末日 As Date = dte年月.AddMonths(1).AddDays(-1)
+        Dim dec前年 As Decimal = 0
+        Dim dec本年 As Decimal = 0
+        Dim dec時間 As Decimal = 0
+        Get_指定日残(CInt(dte末日.ToString("yyyyMMdd")), dec前年, dec本年, dec時間, True)
+        If dec前年 + dec本年 < 0 OrElse (tbl新.Rows.Count > 0 AndAlso Is付与(dte末日) = False) Then
+            Call Write_使用DATA(dte年月, tbl旧)
+            Return "有給の残りを超えるため登録できません"
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Replaces the usage rows of 社員No in the month starting dte年月 with tbl (日付, 有給種別CD), then
+    ''' recomputes the carried balance of the later grants (Update_付与DATA), which count the usage before them.
+    ''' </summary>
+    Private Sub Write_使用DATA(ByVal dte年月 As Date, ByVal tbl As DataTable)
+        Dim int開始 As Integer = CInt(dte年月.ToString("yyyyMMdd"))
+        Dim int終了 As Integer = CInt(dte年月.AddMonths(1).AddDays(-1).ToString("yyyyMMdd"))
+        m_clsICF.ExecQuery("DELETE FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=?",
+                           m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), int開始, int終了)
+        For Each dRow As DataRow In tbl.Rows
+            Create_有給利用DATA(CInt(dRow("日付")), CInt(dRow("有給種別CD")))
+        Next
+
+        Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT 日付 FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>? AND 削除済FLG=0 ORDER BY 日付",
+                                                     "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e付与DATA), int開始)
+        For Each dRow As DataRow In ds.Tables(0).Rows
+            m_Local.int最終付与日 = CInt(dRow("日付"))
+            Update_付与DATA()
+        Next
+        ds.Dispose()
+    End Sub
+
+    ''' <summary>True when there is a row Get_指定日残 counts from: 初期 or 付与 data up to two years before dte日付.</summary>
+    Private Function Is付与(ByVal dte日付 As Date) As Boolean
+        Dim strSQL As String = "SELECT 日付 FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分 IN(?,?) AND 日付<=? AND 日付>? AND 削除済FLG=0"
+        Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e初期DATA),
+                                                     CInt(cls_YKU.EN_有給DATA区分CD.e付与DATA), CInt(dte日付.ToString("yyyyMMdd")), CInt(dte日付.AddYears(-2).ToString("yyyyMM01")))
+        Is付与 = ds.Tables(0).Rows.Count > 0
+        ds.Dispose()
+    End Function
+
     ''' <summary>
     ''' Returns True when any row matches. A 日付 of 0 drops the date condition.
     ''' </summary>

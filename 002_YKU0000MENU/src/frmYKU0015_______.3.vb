@@ -212,7 +212,7 @@ Partial Public Class frmYKU0015_個別有給入力
             Get_cmb(intSlot).SelectedIndex = 0
             Get_cmb(intSlot).Enabled = bln当月 AndAlso m_Local.int社員No <> 0
         Next
-        For Each dRow As DataRow In Get_使用DATA().Rows
+        For Each dRow As DataRow In m_cls有給.Get_有給利用DATA(m_Local.dte表示年月).Rows
             Call Set_種別(Get_cmb(int空き + CInt(dRow("日付")) Mod 100), CInt(dRow("有給種別CD")))
         Next
         Call Set_残数()
@@ -248,83 +248,22 @@ Partial Public Class frmYKU0015_個別有給入力
 
 #Region "登録"
     ''' <summary>
-    ''' Writes the marks of the month shown as usage rows in place of the month's earlier ones. The
-    ''' balance at the month end is then taken by cls_有給管理's rules; if it is below 0, or leave is
-    ''' marked with no grant to take it from, the earlier rows are put back and the marks refused.
-    ''' Hours need the employee's daily working time, which turns them into days.
+    ''' Writes the marks of the month shown through cls_有給管理.Save_有給利用DATA, which refuses them
+    ''' (the reason shown, the earlier rows kept) by the rules of one employee's month.
     ''' </summary>
     Private Function Save_有給() As Boolean
-        Dim tbl旧 As DataTable = Get_使用DATA()
-        Dim tbl新 As DataTable = tbl旧.Clone()
+        Dim tbl新 As DataTable = m_cls有給.Get_有給利用DATA(m_Local.dte表示年月).Clone()
         Dim int空き As Integer = m_Local.dte表示年月.DayOfWeek
-        Dim bln時間 As Boolean = False
         For intDay As Integer = 1 To Date.DaysInMonth(m_Local.dte表示年月.Year, m_Local.dte表示年月.Month)
             Dim int種別 As Integer = Get_種別CD(Get_cmb(int空き + intDay).Text)
             If int種別 <> cls_YKU.EN_有給種別CD.e無し Then
                 tbl新.Rows.Add(Get_年月日(m_Local.dte表示年月) + intDay - 1, int種別)
-                If int種別 <= cls_YKU.EN_有給種別CD.e7H Then bln時間 = True
             End If
         Next
 
-        Dim cls従業員 As New cls_従業員
-        cls従業員.ConnectionString = m_Local.strConnectionString
-        cls従業員.会社CD = m_Local.int会社CD
-        cls従業員.Read(m_Local.int社員No)
-        If bln時間 AndAlso cls従業員.日所定労働時間 = 0 Then
-            MsgBox("日所定労働時間が設定されていないため、時間単位の有給は登録できません", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "確認")
-            Return False
-        End If
-
-        Call Write_使用DATA(tbl新)
-        Dim dte末日 As Date = m_Local.dte表示年月.AddMonths(1).AddDays(-1)
-        Dim dec前年 As Decimal = 0
-        Dim dec本年 As Decimal = 0
-        Dim dec時間 As Decimal = 0
-        m_cls有給.Get_指定日残(Get_年月日(dte末日), dec前年, dec本年, dec時間, True)
-        If dec前年 + dec本年 < 0 OrElse (tbl新.Rows.Count > 0 AndAlso Is付与(dte末日) = False) Then
-            Call Write_使用DATA(tbl旧)
-            MsgBox("有給の残りを超えるため登録できません", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "確認")
-            Return False
-        End If
-        Return True
-    End Function
-
-    ''' <summary>
-    ''' Replaces the month's usage rows of the employee with tbl (日付, 有給種別CD), then recomputes the
-    ''' carried balance of the later grants (Update_付与DATA), which count the usage before them.
-    ''' </summary>
-    Private Sub Write_使用DATA(tbl As DataTable)
-        Dim int開始 As Integer = Get_年月日(m_Local.dte表示年月)
-        Dim int終了 As Integer = Get_年月日(m_Local.dte表示年月.AddMonths(1).AddDays(-1))
-        m_clsICF.ExecQuery("DELETE FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=?",
-                           m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), int開始, int終了)
-        For Each dRow As DataRow In tbl.Rows
-            m_cls有給.Create_有給利用DATA(CInt(dRow("日付")), CInt(dRow("有給種別CD")))
-        Next
-
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT 日付 FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>? AND 削除済FLG=0 ORDER BY 日付",
-                                                     "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e付与DATA), int開始)
-        For Each dRow As DataRow In ds.Tables(0).Rows
-            m_cls有給.最終付与日 = CInt(dRow("日付"))
-            m_cls有給.Update_付与DATA()
-        Next
-        ds.Dispose()
-    End Sub
-
-    ''' <summary>Usage rows (日付, 有給種別CD) of the employee in the month shown.</summary>
-    Private Function Get_使用DATA() As DataTable
-        Dim strSQL As String = "SELECT 日付,有給種別CD FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=? ORDER BY 日付"
-        Return m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA),
-                                        Get_年月日(m_Local.dte表示年月), Get_年月日(m_Local.dte表示年月.AddMonths(1).AddDays(-1))).Tables(0)
-    End Function
-
-    ''' <summary>True when there is a row Get_指定日残 counts from: 初期 or 付与 data up to two years before dte日付.</summary>
-    Private Function Is付与(dte日付 As Date) As Boolean
-        Dim strSQL As String = "SELECT 日付 FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分 IN(?,?) AND 日付<=? AND 日付>? AND 削除済FLG=0"
-        Dim ds As DataSet = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e初期DATA),
-                                                     CInt(cls_YKU.EN_有給DATA区分CD.e付与DATA), Get_年月日(dte日付), CInt(dte日付.AddYears(-2).ToString("yyyyMM01")))
-        Is付与 = ds.Tables(0).Rows.Count > 0
-        ds.Dispose()
+        Dim str理由 As String = m_cls有給.Save_有給利用DATA(m_Local.dte表示年月, tbl新)
+        If str理由 <> "" Then MsgBox(str理由, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "確認")
+        Return str理由 = ""
     End Function
 #End Region
 

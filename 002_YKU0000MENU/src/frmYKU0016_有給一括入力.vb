@@ -1,7 +1,7 @@
 ''' <summary>
 ''' 有給一括入力: the same leave on the same day for several employees, picked with
-''' frmYKU0009_社員選択. Writes one usage row (D_10_有給情報, DATA区分 3) per employee, as the menu's list
-''' and cls_有給管理 read them. DialogResult OK once written.
+''' frmYKU0009_社員選択. Writes one usage row (D_10_有給情報, DATA区分 3) per employee by the rules of
+''' 有給個別入力 (cls_有給管理.Save_有給利用DATA); those refused are listed with why. DialogResult OK once done.
 ''' </summary>
 Public Class frmYKU0016_有給一括入力
     Inherits System.Windows.Forms.Form
@@ -129,20 +129,27 @@ Public Class frmYKU0016_有給一括入力
         Dim cls有給 As New cls_有給管理
         cls有給.ConnectionString = m_Local.strConnectionString
         cls有給.会社CD = m_Local.int会社CD
+        Dim dte年月 As New Date(dte_日付.Value.Year, dte_日付.Value.Month, 1)
+        Dim lst拒否 As New List(Of String)
         Try
+            ' 有給個別入力 の登録と同じ: その月の有給に 1 日足して Save_有給利用DATA (同じ日は 1 つだけ)
             For Each dRow As DataRow In tbl.Rows
-                Dim ds As DataSet = m_clsICF.GetQueryDataSet("SELECT MAX(連番) AS 最大値 FROM D_10_有給情報 WHERE 会社CD=? AND 日付=? AND DATA区分=? AND 社員No=?",
-                                                             "t_Tmp", m_Local.int会社CD, int日付, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA), dRow("社員No"))
-                cls有給.連番 = CInt(Val(ds.Tables(0).Rows(0)("最大値").ToString)) + 1
                 cls有給.社員No = CInt(dRow("社員No"))
                 cls有給.氏名 = dRow("氏名").ToString
-                cls有給.Create_有給利用DATA(int日付, int種別)
+                Dim tbl月 As DataTable = cls有給.Get_有給利用DATA(dte年月)
+                Dim str理由 As String = "同じ日の有給が登録済みです"
+                If tbl月.Select("日付=" & int日付).Length = 0 Then
+                    tbl月.Rows.Add(int日付, CInt(int種別))
+                    str理由 = cls有給.Save_有給利用DATA(dte年月, tbl月)
+                End If
+                If str理由 <> "" Then lst拒否.Add(dRow("社員No").ToString & "　" & dRow("氏名").ToString & "：" & str理由)
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "有給一括入力")
             Exit Sub
         End Try
-        MsgBox(tbl.Rows.Count & "名分の有給（" & cmb_有給種別.Text & "）を登録しました。", MsgBoxStyle.Information, "有給一括入力")
+        MsgBox(tbl.Rows.Count - lst拒否.Count & "名分の有給（" & cmb_有給種別.Text & "）を登録しました。" &
+               If(lst拒否.Count > 0, vbNewLine & "登録できなかった社員:" & vbNewLine & String.Join(vbNewLine, lst拒否), ""), MsgBoxStyle.Information, "有給一括入力")
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub

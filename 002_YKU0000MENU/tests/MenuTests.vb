@@ -236,41 +236,89 @@ Public Class MenuTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 有給一括入力 on dte, the kind at int種別 in its list, for the employees 社員No picked in
+    ''' frmYKU0009; returns the texts of the message boxes it shows.
+    ''' </summary>
+    Private Shared Function 一括入力(db As TestDb, dte As Date, int種別 As Integer, ParamArray 社員No() As Integer) As List(Of String)
+        Dim boxes As New List(Of String)
+        MenuDriver.RunAnswering(
+            Sub()
+                Using frm As New frmYKU0016_有給一括入力
+                    frm.ConectionString = db.ConnectionString
+                    frm.会社CD = 1
+                    frm.システム日付 = dte
+                    MenuDriver.CallOn(frm, "frmYKU0016_有給一括入力_Load", frm, EventArgs.Empty)
+                    MenuDriver.CallOn(frm, "btn_社員選択_Click", Nothing, EventArgs.Empty)
+                    Assert.Equal(社員No.Length, frm.lst_社員.Items.Count)
+                    frm.cmb_有給種別.SelectedIndex = int種別
+                    MenuDriver.CallOn(frm, "btn_登録_Click", Nothing, EventArgs.Empty)
+                    Assert.Equal(DialogResult.OK, frm.DialogResult)
+                End Using
+            End Sub,
+            Function(frm)
+                Dim sel = TryCast(frm, frmYKU0009_社員選択)
+                If sel Is Nothing Then
+                    boxes.Add(CStr(frm.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(frm)))
+                    Return MenuDriver.Close(frm)
+                End If
+                For Each r As DataGridViewRow In sel.dgv_社員選択.Rows
+                    If Not r.IsNewRow Then r.Cells(0).Value = 社員No.Contains(CInt(r.Cells(1).Value))
+                Next
+                sel.btn_確定.PerformClick()
+                Return True
+            End Function)
+        Return boxes
+    End Function
+
     <Fact>
     Public Sub BulkInput_WritesOneUsageRowPerPickedEmployee()
         Using db As New TestDb
             Add社員と有給(db)
             db.Add社員(3, 20240401, 5, 8, 0)
+            db.Add有給(3, 20241001, 2, 0, 0, 10)
             db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給付与方法_1日=1, 有給付与方法_半日=1")
-            Dim forms As New List(Of String)
-            MenuDriver.RunAnswering(
-                Sub()
-                    Using frm As New frmYKU0016_有給一括入力
-                        frm.ConectionString = db.ConnectionString
-                        frm.会社CD = 1
-                        frm.システム日付 = #3/10/2025#
-                        MenuDriver.CallOn(frm, "frmYKU0016_有給一括入力_Load", frm, EventArgs.Empty)
-                        MenuDriver.CallOn(frm, "btn_社員選択_Click", Nothing, EventArgs.Empty)
-                        Assert.Equal(2, frm.lst_社員.Items.Count)
-                        frm.cmb_有給種別.SelectedIndex = 1                    ' 半日
-                        MenuDriver.CallOn(frm, "btn_登録_Click", Nothing, EventArgs.Empty)
-                        Assert.Equal(DialogResult.OK, frm.DialogResult)
-                    End Using
-                End Sub,
-                Function(frm)
-                    forms.Add(frm.Text)
-                    Dim sel = TryCast(frm, frmYKU0009_社員選択)
-                    If sel Is Nothing Then Return MenuDriver.Close(frm)
-                    For Each r As DataGridViewRow In sel.dgv_社員選択.Rows      ' all but 2
-                        If Not r.IsNewRow Then r.Cells(0).Value = (CInt(r.Cells(1).Value) <> 2)
-                    Next
-                    sel.btn_確定.PerformClick()
-                    Return True
-                End Function)
-            Assert.Equal(2, forms.Count)
+            Assert.Single(一括入力(db, #3/10/2025#, 1, 1, 3))                   ' 半日
             Dim rows = db.ICF.GetQueryDataSet("SELECT * FROM D_10_有給情報 WHERE 日付=20250310 ORDER BY 社員No", "t_Tmp").Tables(0).Rows
             Assert.Equal({"1:3:12:0.5:0:山田", "3:3:12:0.5:0:山田"},
                          From r As DataRow In rows Select String.Join(":", r("社員No"), r("DATA区分"), r("有給種別CD"), r("使用日数"), r("使用時間数"), r("氏名")))
+        End Using
+    End Sub
+
+    ''' <summary>A day the employee already has, and a day with no grant to take it from, are refused for him alone.</summary>
+    <Fact>
+    Public Sub BulkInput_RefusesTheSameDayAndMoreThanTheBalance()
+        Using db As New TestDb
+            Add社員と有給(db)
+            db.Add社員(3, 20240401, 5, 8, 0)                                  ' no grant yet
+            db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給付与方法_1日=1")
+            Dim boxes = 一括入力(db, #1/15/2025#, 0, 1, 2, 3)                 ' 1日; 山田 (1) has 2H that day
+            Assert.Equal({"1名分の有給（1日）を登録しました。", "登録できなかった社員:", "1　山田：同じ日の有給が登録済みです",
+                          "3　山田：有給の残りを超えるため登録できません"}, boxes.Single.Split({vbNewLine}, StringSplitOptions.None))
+            Dim rows = db.ICF.GetQueryDataSet("SELECT 社員No,有給種別CD FROM D_10_有給情報 WHERE 日付=20250115 ORDER BY 社員No", "t_Tmp").Tables(0).Rows
+            Assert.Equal({"1:2", "2:24"}, From r As DataRow In rows Select String.Join(":", r.ItemArray))
+        End Using
+    End Sub
+
+    ''' <summary>A day in an earlier grant year: the later grant's 繰越残 and the list's 有給残 are taken down, as 有給個別入力 does.</summary>
+    <Fact>
+    Public Sub BulkInput_RecalculatesTheLaterGrants()
+        Using db As New TestDb
+            Add社員と有給(db)
+            db.ICF.ExecQuery("UPDATE M_09_社員 SET 次回付与日=20251001")
+            db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給付与方法_1日=1")
+            Dim lst一覧 As New List(Of String)
+            Dim 一覧 = Sub()
+                         Using m As New MenuDriver(db, #10/15/2025#)
+                             m.Call("Set_Data")
+                             lst一覧.AddRange({m.Cell(0, 9), m.Cell(0, 56)})
+                         End Using
+                     End Sub
+            TestDb.Run(一覧)                                                  ' makes the grants of 2025/10/01
+            Assert.Single(一括入力(db, #3/10/2025#, 0, 1))                     ' 1日 for 山田
+            TestDb.Run(一覧)
+            ' 山田: 8.5 days carried into 2025/10/01 and 12 granted; one day less after.
+            Assert.Equal({"8.5", "20.5", "7.5", "19.5"}, lst一覧)
         End Using
     End Sub
 
