@@ -217,6 +217,7 @@ Partial Public Class frmYKU0000_MENU
             .ConectionString = m_Local.strConnectionString
             .会社CD = m_Local.int会社CD
             .システム日付 = m_Local.dteシステム日付
+            .起動MODE = m_Local.int起動MODE
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Call Set_Data()
             End If

@@ -10,6 +10,7 @@ Public Class frmYKU0016_有給一括入力
         Dim strConnectionString As String
         Dim int会社CD As Integer
         Dim str選択 As String                   '選んだ社員No（; 区切り）
+        Dim int起動MODE As cls_YKU会社.EN_起動MODE
     End Structure
 
     Private m_Local As STRUCT_LOCAL
@@ -62,6 +63,11 @@ Public Class frmYKU0016_有給一括入力
             m_Local.int会社CD = value
         End Set
     End Property
+    Public WriteOnly Property 起動MODE As cls_YKU会社.EN_起動MODE
+        Set(ByVal value As cls_YKU会社.EN_起動MODE)
+            m_Local.int起動MODE = value
+        End Set
+    End Property
     ''' <summary>取得日の初期値</summary>
     Public WriteOnly Property システム日付 As Date
         Set(value As Date)
@@ -69,7 +75,7 @@ Public Class frmYKU0016_有給一括入力
         End Set
     End Property
 
-    ''' <summary>The kinds of leave the company grants (1日, 半日, 1 to 7 hours).</summary>
+    ''' <summary>The kinds of leave the company grants (1日, 半日, 1 to 7 hours); no 登録 once the licence has expired.</summary>
     Private Sub frmYKU0016_有給一括入力_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim cls会社 As New cls_YKU会社
         cls会社.ConnectionString = m_Local.strConnectionString
@@ -84,6 +90,9 @@ Public Class frmYKU0016_有給一括入力
             Next
         End If
         cmb_有給種別.DataSource = lst
+        If m_Local.int起動MODE = cls_YKU会社.EN_起動MODE.期限切版 Then '期限切れの場合は、登録ボタンを押せない
+            btn_登録.Enabled = False
+        End If
     End Sub
 
     Private Sub btn_社員選択_Click(sender As Object, e As EventArgs) Handles btn_社員選択.Click
