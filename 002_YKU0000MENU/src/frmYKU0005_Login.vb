@@ -27,7 +27,7 @@ Public Class frmYKU0005_Login
         Me.MinimizeBox = False
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.ClientSize = New Size(380, 150)
-        lbl_会社名.SetBounds(10, 12, 360, 20)
+        lbl_会社名.SetBounds(10, 12, 360, 24)
         Dim lbl As New Label With {.Text = "パスワード", .AutoSize = True, .Location = New Point(10, 53)}
         txt_PASS.SetBounds(110, 50, 260, 24)
         txt_PASS.PasswordChar = "*"c
@@ -81,6 +81,9 @@ Public Class frmYKU0005_Login
             Me.Close()
         Else
             MsgBox("パスワードが違います", MsgBoxStyle.Exclamation, "ログイン")
+            ' Mono leaves the box owned by this form and undisposed: the finalizer, freeing either of them,
+            ' would lay this form out with its Font already freed (fatal). Disposed here instead.
+            For Each frm As Form In Me.OwnedForms : frm.Dispose() : Next
             txt_PASS.SelectAll()
             txt_PASS.Focus()
         End If

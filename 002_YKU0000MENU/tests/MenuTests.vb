@@ -297,4 +297,40 @@ Public Class MenuTests
                        End Using
                    End Sub)
     End Sub
+
+    ''' <summary>The login as Form1_Load shows it: a wrong password is refused, the right one lets in; the menu works on.</summary>
+    <Fact>
+    Public Sub Login_WrongThenRightPassword_TheMenuWorksOn()
+        Using db As New TestDb
+            Add社員と有給(db)
+            Dim forms As New List(Of String)
+            MenuDriver.RunAnswering(
+                Sub()
+                    Using m As New MenuDriver(db, #3/31/2025#)
+                        Dim frm As New frmYKU0005_Login With {.DEMO = True, .PASS = "abc", .ConectionString = db.ConnectionString, .会社CD = 1}
+                        Assert.Equal(DialogResult.OK, frm.ShowDialog())
+                        Assert.Empty(frm.OwnedForms)                ' the refusal's box is not left to the finalizer
+                        frm = Nothing
+                        GC.Collect()
+                        GC.WaitForPendingFinalizers()
+                        m.Call("Set_Data")
+                        Assert.Equal(2, m.Menu.spd_Info.ActiveSheet.RowCount)
+                    End Using
+                End Sub,
+                Function(frm)
+                    forms.Add(frm.Text)
+                    Dim login = TryCast(frm, frmYKU0005_Login)
+                    If login Is Nothing Then Return MenuDriver.Close(frm)        ' パスワードが違います
+                    forms.Add(login.lbl_会社名.Text)
+                    login.BeginInvoke(Sub()
+                                          login.txt_PASS.Text = "xyz"
+                                          login.btn_OK.PerformClick()       ' its box is answered meanwhile
+                                          login.txt_PASS.Text = "abc"
+                                          login.btn_OK.PerformClick()
+                                      End Sub)
+                    Return True
+                End Function)
+            Assert.Equal({"ログイン【お試し版】", "テスト商事", "ログイン"}, forms)
+        End Using
+    End Sub
 End Class
