@@ -348,9 +348,9 @@ Public Class MenuTests
 
     ''' <summary>
     ''' The program's own start (Form1_Load, Shown) in a folder whose pellalin\有給 holds db's file, each
-    ''' form it opens answered OK; body runs on the started menu, which is then closed (終了).
+    ''' form it opens answered OK (or by answer); body runs on the started menu, which is then closed (終了).
     ''' </summary>
-    Private Shared Sub Start(db As TestDb, body As Action(Of frmYKU0000_MENU))
+    Private Shared Sub Start(db As TestDb, body As Action(Of frmYKU0000_MENU), Optional answer As Func(Of Form, Boolean) = Nothing)
         Dim strCwd As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = db.Folder
         Try
@@ -362,7 +362,7 @@ Public Class MenuTests
                                             body(frm)
                                             frm.btn_終了.PerformClick()
                                         End Using
-                                    End Sub, Function(frm) MenuDriver.Close(frm))
+                                    End Sub, If(answer, Function(frm) MenuDriver.Close(frm)))
         Finally
             Environment.CurrentDirectory = strCwd
         End Try
@@ -398,6 +398,36 @@ Public Class MenuTests
             Dim files = Directory.GetFiles(strTo)
             Assert.Single(files)
             Assert.Equal(File.ReadAllBytes(Path.Combine(db.Folder, "Holiday.mdb")), File.ReadAllBytes(files(0)))
+        End Using
+    End Sub
+
+    ''' <summary>The login at the start: a wrong password is refused, the right one lets in; the menu works on.</summary>
+    <Fact>
+    Public Sub Login_WrongThenRightPassword_TheMenuWorksOn()
+        Using db As New TestDb
+            Add社員と有給(db)
+            db.ICF.ExecQuery("UPDATE M_01_会社 SET PASS管理FLG=1, PASS='abc'")
+            Dim forms As New List(Of String)
+            Start(db, Sub(menu)
+                          GC.Collect()                                  ' the refused login's box is not left to the finalizer
+                          GC.WaitForPendingFinalizers()
+                          Assert.Equal(2, menu.spd_Info.ActiveSheet.RowCount)
+                      End Sub,
+                  Function(frm)
+                      forms.Add(frm.Text)
+                      Dim login = TryCast(frm, frmYKU0005_Login)
+                      If login Is Nothing Then Return MenuDriver.Close(frm)
+                      forms.Add(login.lbl_会社名.Text)
+                      login.BeginInvoke(Sub()
+                                            login.txt_PASS.Text = "xyz"
+                                            login.btn_OK.PerformClick()       ' its box is answered meanwhile
+                                            forms.Add("owned " & login.OwnedForms.Length)
+                                            login.txt_PASS.Text = "abc"
+                                            login.btn_OK.PerformClick()
+                                        End Sub)
+                      Return True
+                  End Function)
+            Assert.Equal({"ログイン【お試し版】", "テスト商事", "ログイン", "owned 0"}, forms.Take(4))
         End Using
     End Sub
 End Class
