@@ -3,7 +3,6 @@ Partial Public Class frmYKU0015_個別有給入力
     Inherits System.Windows.Forms.Form
 
     Private Structure STRUCT_LOCAL
-        Dim strConnectionString As String
         Dim int会社CD As Integer
         Dim dteシステム日付 As Date
         Dim int起動MODE As cls_YKU会社.EN_起動MODE
@@ -16,7 +15,6 @@ Partial Public Class frmYKU0015_個別有給入力
 #Region "Property"
     Public WriteOnly Property ConectionString() As String
         Set(ByVal value As String)
-            m_Local.strConnectionString = value
             m_clsICF.ConectionString = value
             m_cls有給.ConnectionString = value
             m_cls会社.ConnectionString = value
