@@ -133,14 +133,14 @@ namespace PELNOTRA.CRM.ActiveReports
 				{
 					if (複写あり)
 					{
-						_PDAR.Printer.PrinterSettings.SetHdevmode(DevModeInOut);
+						_PDAR.Printer.PrinterSettings.SetHdevmode(hDevModeInOut);
 						// This copies the whole page settings from the updated DEVMODE, not just
 						// the margins.
 						arDoc.Printer.DefaultPageSettings = _PDAR.Printer.PrinterSettings.DefaultPageSettings; //余白関連の設定のコピー（余白以外の設定もコピー）
 					}
 					else
 					{
-						_PD.PrinterSettings.SetHdevmode(DevModeInOut);
+						_PD.PrinterSettings.SetHdevmode(hDevModeInOut);
 					}
 				}
 				return ret;
