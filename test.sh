@@ -10,8 +10,8 @@ LOG=$(mktemp)
 trap 'rm -f "$LOG"' EXIT
 run() {
   xvfb-run -a -s "-screen 0 1600x1200x24" mono "$RUNNER" \
-    002_YKU0000MENU/tests/bin/Debug/net48/YKU0000MENU.Tests.dll \
-    001_PELNOTRACRMActiveReports/tests/bin/Debug/net48/PELNOTRA.CRM.ActiveReports.Tests.dll \
+    YKU0000_MENU/tests/bin/Debug/net48/YKU0000MENU.Tests.dll \
+    PELNOTRA.CRM.ActiveReports/tests/bin/Debug/net48/PELNOTRA.CRM.ActiveReports.Tests.dll \
     -parallel none -noshadow "$@" >"$LOG" 2>&1
 }
 # Now and then Mono finds no display on the fresh Xvfb ("Could not open display"): then once more.
