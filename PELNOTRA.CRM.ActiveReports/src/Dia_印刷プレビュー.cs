@@ -230,8 +230,7 @@ namespace PELNOTRA.CRM.ActiveReports
 	}
 	private void arv_プレビュー_ToolClick(System.Object sender, DataDynamics.ActiveReports.Toolbar.ToolClickEventArgs e)
 	{
-		Int64 lngID = e.Tool.Id;
-		switch (lngID)
+		switch (e.Tool.Id)
 		{
 			case 5001:
 				RunPrinting();
