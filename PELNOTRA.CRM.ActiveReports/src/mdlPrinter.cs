@@ -123,7 +123,7 @@ namespace PELNOTRA.CRM.ActiveReports
 				ret = DocumentProperties(hwnd, hPrinter, strPrinter, DevModeInOut, DevModeInEdit, DM_IN_BUFFER + DM_OUT_BUFFER + DM_IN_PROMPT);
 
 				//出力済みDevMode構造体が空の場合出力しない
-				if (hDevModeInOut.Equals((IntPtr)0))
+				if (hDevModeInOut.Equals(IntPtr.Zero))
 				{
 					return 0;
 				}
