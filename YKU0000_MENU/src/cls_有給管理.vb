@@ -1289,7 +1289,7 @@ Public Class cls_有給管理
         ' A negative result is the unused part of the last day taken, so -300 becomes 5 h left (2
         ' + 8 - 5). It is passed through Calc_端数処理 with the 切捨 option.
         If int結果時間 < 0 Then
-            dec時間 = m_clsICF.Calc_端数処理(CDbl(int結果時間 * -1 / 60), cls_PelnotraCommonFunction.端数処理.切捨)
+            dec時間 = m_clsICF.Calc_端数処理(int結果時間 * -1 / 60, cls_PelnotraCommonFunction.端数処理.切捨)
         Else
             ' When the hours used exactly match the hours left, the hours become 0. With no hours
             ' used and a zero result, the hours stay as passed in.

@@ -18,7 +18,7 @@ Partial Public Class frmYKU0000_MENU
         '******************************
 
         'ログを出力します
-        Dim strNow As String = CStr(Now.ToString("yyyyMMdd HHmmss"))
+        Dim strNow As String = Now.ToString("yyyyMMdd HHmmss")
         '起動ログは常に採る!!!
         m_clsLOG.LogFileWrite("frmYKU0000_MENU", "Init_Form(1)", strNow, "起動ログ.log")
 
@@ -48,7 +48,7 @@ Partial Public Class frmYKU0000_MENU
         End If
 
         'ログを出力します
-        strNow = CStr(Now.ToString("yyyyMMdd HHmmss"))
+        strNow = Now.ToString("yyyyMMdd HHmmss")
         '起動ログは常に採る!!!
         m_clsLOG.LogFileWrite("frmSLY0000_MENU", "Init_Form(2)", strNow, "起動ログ.log")
 
@@ -89,7 +89,7 @@ Partial Public Class frmYKU0000_MENU
 
 
         'ログを出力します
-        strNow = CStr(Now.ToString("yyyyMMdd HHmmss"))
+        strNow = Now.ToString("yyyyMMdd HHmmss")
         '起動ログは常に採る!!!
         m_clsLOG.LogFileWrite("frmSLY0000_MENU", "Init_Form(3)", strNow, "起動ログ.log")
 
