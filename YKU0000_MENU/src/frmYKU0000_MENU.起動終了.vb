@@ -75,8 +75,7 @@ Partial Public Class frmYKU0000_MENU
             System.IO.File.Copy(strFrom, strTo & "\Holiday_" & Now.ToString("yyyy_MM_dd_HHmmss") & ".mdb", True)
             Run_BackUP = True
         Catch ex As Exception
-            Dim strMSG As String = ex.Message
-            MessageBox.Show(strMSG, "エラー - 有給管理君", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "エラー - 有給管理君", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         If Run_BackUP = True Then
             If blnDELETE = True Then
