@@ -399,7 +399,7 @@ Partial Public Class frmYKU0000_MENU
         SQLstring &= " AND 日付=" & int付与日
         SQLstring &= " AND 削除済FLG=0"
         SQLstring &= " AND 社員No=" & int社員No
-        SQLstring &= " AND DATA区分 in(" & CStr(1) & "," & CStr(2) & ")"
+        SQLstring &= " AND DATA区分 in(" & CStr(EN_有給DATA区分CD.e初期DATA) & "," & CStr(EN_有給DATA区分CD.e付与DATA) & ")"
         SQLstring &= " ORDER BY DATA区分 DESC"
 
         Dim ds As DataSet = m_clsICF.GetQueryDataSet(SQLstring, "t_Tmp")
@@ -488,7 +488,7 @@ Partial Public Class frmYKU0000_MENU
         SQLstring &= " AND 日付>=" & int付与日
         SQLstring &= " AND 削除済FLG=0"
         SQLstring &= " AND 社員No=" & int社員No
-        SQLstring &= " AND DATA区分 IN(" & CStr(3) & "," & CStr(4) & "," & CStr(1) & ")"
+        SQLstring &= " AND DATA区分 IN(" & CStr(EN_有給DATA区分CD.e有給利用DATA) & "," & CStr(EN_有給DATA区分CD.e調整DATA) & "," & CStr(EN_有給DATA区分CD.e初期DATA) & ")"
         SQLstring &= " ORDER BY 日付,DATA区分"
 
         Dim intCol As Integer = 0
