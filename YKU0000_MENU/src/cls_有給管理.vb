@@ -410,7 +410,7 @@ Public Class cls_有給管理
         Dim intYear残日数 As Integer = 0
         ' Grants are in whole days, so 本年残時間 is written as 0 here.
         Dim intYear残時間 As Integer = 0
-        Dim int入社日 As Date
+        Dim dte入社日 As Date
         '出勤率が満たない時の残日数設定
         Dim cls As cls_従業員 = New cls_従業員()
         With cls
@@ -420,7 +420,7 @@ Public Class cls_有給管理
             ' If the employee is not found, the new grant is 0 days and 入社日 stays the default
             ' Date.
             If .Read(0) Then
-                int入社日 = .入社日
+                dte入社日 = .入社日
                 intYear残日数 = Get_付与日数(.入社日, .週所定労働日数, .週所定労働時間_合計)
             End If
         End With
@@ -504,11 +504,11 @@ Public Class cls_有給管理
                 Dim int初回 As Integer = 0
                 Dim int前回 As Integer = 0
                 '初年度算出基準日
-                Call Set_付与日(CStr(int入社日), int初回, int前回, int次回付与日)
+                Call Set_付与日(CStr(dte入社日), int初回, int前回, int次回付与日)
             Case cls_YKU会社.EN_付与タイミング.e翌年度基準
                 Dim int初回 As Integer = 0
                 Dim int前回 As Integer = 0
-                Call Set_付与日(CStr(int入社日), int初回, int前回, int次回付与日)
+                Call Set_付与日(CStr(dte入社日), int初回, int前回, int次回付与日)
         End Select
 
         '最終付与日と次回付与日を社員マスタ更新
@@ -897,19 +897,19 @@ Public Class cls_有給管理
 
         Get_付与回数 = 0
 
-        Dim dte付与日数 As Date = dte入社日 '指定日付数
+        Dim dte付与日 As Date = dte入社日 '指定日付数
 
         'First
-        If (CDbl(dte付与日数.ToString("yyyyMMdd"))) < m_Local.int最終付与日 Then
+        If (CDbl(dte付与日.ToString("yyyyMMdd"))) < m_Local.int最終付与日 Then
             Get_付与回数 += 1
-            dte付与日数 = dte付与日数.AddMonths(6)
+            dte付与日 = dte付与日.AddMonths(6)
         Else
             Exit Function
         End If
 
-        Do While (CDbl(dte付与日数.ToString("yyyyMMdd"))) < m_Local.int最終付与日
+        Do While (CDbl(dte付与日.ToString("yyyyMMdd"))) < m_Local.int最終付与日
             Get_付与回数 += 1
-            dte付与日数 = dte付与日数.AddYears(1)
+            dte付与日 = dte付与日.AddYears(1)
         Loop
 
     End Function
@@ -918,7 +918,7 @@ Public Class cls_有給管理
     ''' The balance as of a date is the latest 初期 or 付与 row on or before it, less usage since that
     ''' row. This overload returns carried and this-year hours combined in dec時間数.
     ''' </summary>
-    Public Function Get_指定日残(ByVal int指定年月日 As Integer, ByRef dec前年日数 As Decimal, ByRef dec本年日数 As Decimal, ByRef dec時間数 As Decimal, ByVal btn指定日の使用を含める As Boolean) As Boolean
+    Public Function Get_指定日残(ByVal int指定年月日 As Integer, ByRef dec前年日数 As Decimal, ByRef dec本年日数 As Decimal, ByRef dec時間数 As Decimal, ByVal bln指定日の使用を含める As Boolean) As Boolean
         m_cls会社.Read(0)
         dec前年日数 = 0
         dec本年日数 = 0
@@ -1005,7 +1005,7 @@ Public Class cls_有給管理
             Dim dec使用時間数 As Decimal = 0
             ' Counts usage from the grant date up to the given date, including that date only when
             ' the flag is set.
-            Call Get_期間集計(int付与日, int指定年月日, dec使用日数, dec使用時間数, btn指定日の使用を含める)
+            Call Get_期間集計(int付与日, int指定年月日, dec使用日数, dec使用時間数, bln指定日の使用を含める)
 
             ' Used days are taken off in the company class, and hours follow in the company's
             ' order.
@@ -1036,7 +1036,7 @@ Public Class cls_有給管理
     ''' Works like the other overload but keeps carried and this-year hours apart. Usage on the
     ''' given date itself is never included.
     ''' </summary>
-    Public Function Get_指定日残(ByVal int指定年月日 As Integer, ByRef dec前年日数 As Decimal, ByRef dec本年日数 As Decimal, ByRef dec前年時間数 As Decimal, ByRef dec本年時間数 As Decimal, ByVal btn指定日の使用を含める As Boolean) As Boolean
+    Public Function Get_指定日残(ByVal int指定年月日 As Integer, ByRef dec前年日数 As Decimal, ByRef dec本年日数 As Decimal, ByRef dec前年時間数 As Decimal, ByRef dec本年時間数 As Decimal, ByVal bln指定日の使用を含める As Boolean) As Boolean
         m_cls会社.Read(0)
         dec前年日数 = 0
         dec本年日数 = 0

@@ -456,8 +456,8 @@ Partial Public Class frmYKU0000_MENU
                         m_Local.int会社CD = int会社CD
                         btn_会社選択.Enabled = False
                     Case Else
-                        Dim objSLY0000_IR20_会社選択 As New frmYKU0004_会社選択
-                        With objSLY0000_IR20_会社選択
+                        Dim objYKU0004_会社選択 As New frmYKU0004_会社選択
+                        With objYKU0004_会社選択
                             .ConnectionString = m_Local.strConnectionString
                             .起動FLG = True
                             If .ShowDialog <> Windows.Forms.DialogResult.OK Then
@@ -467,8 +467,8 @@ Partial Public Class frmYKU0000_MENU
                                 m_Local.int会社CD = .選択会社CD
                             End If
                         End With
-                        objSLY0000_IR20_会社選択.Dispose()
-                        objSLY0000_IR20_会社選択 = Nothing
+                        objYKU0004_会社選択.Dispose()
+                        objYKU0004_会社選択 = Nothing
                 End Select
             Case 1
                 lbl_会社名.Text = str会社名
