@@ -806,8 +806,7 @@ Public Class cls_有給管理
                     Case 2
                         Get_付与日数 = 11
                     Case 3
-                        ' CN_初年度翌年月 yields 12 here and in the 4-day table.
-                        Get_付与日数 = CN_初年度翌年月
+                        Get_付与日数 = 12
                     Case 4
                         Get_付与日数 = 14
                     Case 5
@@ -829,7 +828,7 @@ Public Class cls_有給管理
                     Case 4
                         Get_付与日数 = 10
                     Case 5
-                        Get_付与日数 = CN_初年度翌年月
+                        Get_付与日数 = 12
                     Case 6
                         Get_付与日数 = 13
                     Case Else
