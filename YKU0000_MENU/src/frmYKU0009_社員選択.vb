@@ -109,8 +109,8 @@ Public Class frmYKU0009_社員選択
                 For idx As Integer = 0 To s.Length - 1
                     For i As Integer = 0 To .RowCount - 1
                         ' Only the first row whose employee number matches is ticked.
-                        If .Rows(i).Cells(1).Value = s(idx) Then
-                            .Rows(i).Cells(0).Value = True
+                        If .Rows(i).Cells(EN_COL.e社員No).Value = s(idx) Then
+                            .Rows(i).Cells(EN_COL.eCHK).Value = True
                             Exit For
                         End If
                     Next
@@ -144,12 +144,12 @@ Public Class frmYKU0009_社員選択
                         For i As Integer = 0 To .RowCount - 1
                             ' Only the first ticked number is written without a leading semicolon.
                             If m_Local.str選択.Length = 0 Then
-                                If CBool(.Rows(i).Cells(0).Value) Then
-                                    m_Local.str選択 = .Rows(i).Cells(1).Value
+                                If CBool(.Rows(i).Cells(EN_COL.eCHK).Value) Then
+                                    m_Local.str選択 = .Rows(i).Cells(EN_COL.e社員No).Value
                                 End If
                             Else
-                                If CBool(.Rows(i).Cells(0).Value) Then
-                                    m_Local.str選択 &= ";" & .Rows(i).Cells(1).Value
+                                If CBool(.Rows(i).Cells(EN_COL.eCHK).Value) Then
+                                    m_Local.str選択 &= ";" & .Rows(i).Cells(EN_COL.e社員No).Value
                                 End If
                             End If
                         Next
