@@ -58,7 +58,7 @@ Public Class frmYKU0001_会社登録
                     txt_代表者名.Text = .代表者名
                     txt_TEL.Text = .TEL
                     If .有給取得方法 = cls_YKU会社.EN_有給取得方法.e繰越から Then cmb_有給取得条件.SelectedIndex = 1
-                    If .有給付与タイミング >= 1 AndAlso .有給付与タイミング <= 3 Then cmb_有給付与条件.SelectedIndex = .有給付与タイミング - 1
+                    If .有給付与タイミング >= cls_YKU会社.EN_付与タイミング.e入社日基準 AndAlso .有給付与タイミング <= cls_YKU会社.EN_付与タイミング.e翌年度基準 Then cmb_有給付与条件.SelectedIndex = .有給付与タイミング - 1
                     If .有給一斉付与年月 \ 100 >= 1 AndAlso .有給一斉付与年月 \ 100 <= 12 Then num_一斉付与月.Value = .有給一斉付与年月 \ 100
                     If .有給一斉付与年月 Mod 100 >= 1 Then num_一斉付与日.Value = .有給一斉付与年月 Mod 100
                     chk_付与方法_1日.Checked = .有給付与_1日
