@@ -69,8 +69,8 @@ Partial Public Class frmYKU9100_従業員入力
     ''' 残が全部 0 で初期DATAもまだ無いときは書かない（付与日が来ればメニューで付与DATAが作られる）。
     ''' </summary>
     Private Sub Save_社員(int社員No As Integer, str氏名 As String)
-        Dim strNow日 As Integer = CInt(Now.ToString("yyyyMMdd"))
-        Dim strNow時 As Integer = CInt(Now.ToString("HHmmss"))
+        Dim int日 As Integer = CInt(Now.ToString("yyyyMMdd"))
+        Dim int時 As Integer = CInt(Now.ToString("HHmmss"))
         Dim values() As Object = {str氏名, txt_KANA.Text.Trim, CInt(Val(Convert.ToString(cmb_性別.SelectedValue))),
             Get_日付(cmb_生年月日_年, cmb_生年月日_月, cmb_生年月日_日), CInt(Val(Convert.ToString(cmb_部署.SelectedValue))), txt_役職.Text.Trim,
             CInt(Val(Convert.ToString(cmb_勤務形態.SelectedValue))), Get_日付(cmb_入社日付_年, cmb_入社日付_月, cmb_入社日付_日),
@@ -82,12 +82,12 @@ Partial Public Class frmYKU9100_従業員入力
             strSQL = "INSERT INTO M_09_社員 (氏名,カナ氏名,性別,生年月日,部署CD,役職,勤務形態CD,入社日付,退職日付,"
             strSQL &= "週所定労働日数,日所定労働時間,日所定労働分,初回付与日,初回時前回付与日,最新付与日,次回付与日,"
             strSQL &= "登録日,更新日,更新時間,会社CD,社員No,有効FLG,削除済FLG) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,0)"
-            m_clsICF.ExecQuery(strSQL, values.Concat({strNow日, strNow日, strNow時, m_Local.int会社CD, int社員No}).ToArray())
+            m_clsICF.ExecQuery(strSQL, values.Concat({int日, int日, int時, m_Local.int会社CD, int社員No}).ToArray())
         Else
             strSQL = "UPDATE M_09_社員 SET 氏名=?,カナ氏名=?,性別=?,生年月日=?,部署CD=?,役職=?,勤務形態CD=?,入社日付=?,退職日付=?,"
             strSQL &= "週所定労働日数=?,日所定労働時間=?,日所定労働分=?,初回付与日=?,初回時前回付与日=?,最新付与日=?,次回付与日=?,"
             strSQL &= "更新日=?,更新時間=? WHERE 会社CD=? AND 社員No=?"
-            m_clsICF.ExecQuery(strSQL, values.Concat({strNow日, strNow時, m_Local.int会社CD, int社員No}).ToArray())
+            m_clsICF.ExecQuery(strSQL, values.Concat({int日, int時, m_Local.int会社CD, int社員No}).ToArray())
         End If
 
         '導入時の有給残
