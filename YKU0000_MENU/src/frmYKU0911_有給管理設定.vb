@@ -59,7 +59,7 @@ Public Class frmYKU0911_有給管理設定
         End Set
     End Property
 
-    Private Sub frmSLY0911_給与賞与項目設定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmYKU0911_有給管理設定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Up, Keys.Down, Keys.Enter
                 ' Up always moves backward. Down and Enter move forward, or backward with Shift.
@@ -71,7 +71,7 @@ Public Class frmYKU0911_有給管理設定
         End Select
     End Sub
 
-    Private Sub frmSLY0911_給与賞与項目設定_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmYKU0911_有給管理設定_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = Text & " - " & CN_APPNAME
 
         Call Me.Set_項目()
@@ -186,7 +186,7 @@ JUMP_Set_非課税情報:
     ''' <remarks></remarks>
     Private Function IsData_給与賞与項目(ByVal strITEM区分 As String, ByVal intITEMCD As Integer) As Boolean
         Dim strSQL As String = String.Empty
-        Dim insuranceTable As Data.DataSet
+        Dim ds As Data.DataSet
 
         IsData_給与賞与項目 = False
 
@@ -197,15 +197,15 @@ JUMP_Set_非課税情報:
         strSQL = strSQL & " AND 見出区分=0"
         strSQL = strSQL & " AND SUB区分=0"
         strSQL = strSQL & " AND ITEMCD=" & intITEMCD
-        insuranceTable = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
-        With insuranceTable
+        ds = m_clsICF.GetQueryDataSet(strSQL, "t_Tmp")
+        With ds
             If .Tables(0).Rows.Count > 0 Then
                 IsData_給与賞与項目 = True
             End If
         End With
         ' The DataSet is released once the row count has been read.
-        insuranceTable.Dispose()
-        insuranceTable = Nothing
+        ds.Dispose()
+        ds = Nothing
 
     End Function
 
