@@ -112,7 +112,7 @@ Partial Class frmYKU0009_社員選択
         '
         'btn_終了
         '
-        Me.btn_終了.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_終了.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btn_終了.Font = New System.Drawing.Font("メイリオ", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btn_終了.Location = New System.Drawing.Point(460, 407)
         Me.btn_終了.Name = "btn_終了"
@@ -123,7 +123,7 @@ Partial Class frmYKU0009_社員選択
         '
         'btn_確定
         '
-        Me.btn_確定.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btn_確定.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btn_確定.Font = New System.Drawing.Font("メイリオ", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.btn_確定.Location = New System.Drawing.Point(283, 407)
         Me.btn_確定.Name = "btn_確定"

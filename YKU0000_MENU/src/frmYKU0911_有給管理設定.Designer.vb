@@ -126,9 +126,9 @@ Partial Class frmYKU0911_有給管理設定
         'spd_Info
         '
         Me.spd_Info.AccessibleDescription = "spd_Info, Sheet1, Row 0, Column 0, 6ヶ月"
-        Me.spd_Info.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-            Or System.Windows.Forms.AnchorStyles.Left) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.spd_Info.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom _
+            Or System.Windows.Forms.AnchorStyles.Left _
+            Or System.Windows.Forms.AnchorStyles.Right
         Me.spd_Info.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
         Me.spd_Info.Location = New System.Drawing.Point(4, 47)
         Me.spd_Info.Name = "spd_Info"
