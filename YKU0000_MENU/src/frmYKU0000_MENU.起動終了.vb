@@ -28,7 +28,7 @@ Partial Public Class frmYKU0000_MENU
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
 
     End Sub
-    Private Sub frmSLY0000_MENU_FormClosing(sender As Object, e As Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmYKU0000_MENU_FormClosing(sender As Object, e As Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If m_Local.blnINSTALL = False Then
             pnl_Bkup.Visible = True
             Me.Refresh()
@@ -256,7 +256,7 @@ Partial Public Class frmYKU0000_MENU
         m_clsLOG.LogFileWrite("frmSLY0000_MENU", "frmSLY0000_MENU_Shown(2)", Now.ToString("yyyyMMdd HHmmss"), "起動ログ.log")
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmYKU0000_MENU_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Application.CommandLineArgs.Count >= 1 Then
             If My.Application.CommandLineArgs(0) = "INSTALL" Then
                 m_Local.blnINSTALL = True

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
-''' The main menu made (not shown) on a TestDb, as Form1_Load would leave it for company 1: its
+''' The main menu made (not shown) on a TestDb, as frmYKU0000_MENU_Load would leave it for company 1: its
 ''' private state and methods are reached by reflection. The working directory is the TestDb's
 ''' folder meanwhile, where the menu writes its logs.
 ''' </summary>
@@ -18,8 +18,8 @@ Friend NotInheritable Class MenuDriver
         m_strCwd = Environment.CurrentDirectory
         Environment.CurrentDirectory = db.Folder
         Menu = New frmYKU0000_MENU
-        ' Its start has run: showing it (the end of Shown) must not run Form1_Load again.
-        GetType(Form).GetEvent("Load").RemoveEventHandler(Menu, [Delegate].CreateDelegate(GetType(EventHandler), Menu, "Form1_Load"))
+        ' Its start has run: showing it (the end of Shown) must not run frmYKU0000_MENU_Load again.
+        GetType(Form).GetEvent("Load").RemoveEventHandler(Menu, [Delegate].CreateDelegate(GetType(EventHandler), Menu, "frmYKU0000_MENU_Load"))
         SetLocal("strConnectionString", db.ConnectionString)
         SetLocal("strMDBPath", db.Folder)
         SetLocal("int会社CD", 1)

@@ -347,7 +347,7 @@ Public Class MenuTests
     End Sub
 
     ''' <summary>
-    ''' The program's own start (Form1_Load, Shown) in a folder whose pellalin\有給 holds db's file, each
+    ''' The program's own start (frmYKU0000_MENU_Load, Shown) in a folder whose pellalin\有給 holds db's file, each
     ''' form it opens answered OK (or by answer); body runs on the started menu, which is then closed (終了).
     ''' </summary>
     Private Shared Sub Start(db As TestDb, body As Action(Of frmYKU0000_MENU), Optional answer As Func(Of Form, Boolean) = Nothing)
@@ -392,7 +392,7 @@ Public Class MenuTests
             Next
             TestDb.Run(Sub()
                            Using m As New MenuDriver(db, Today)
-                               m.Call("frmSLY0000_MENU_FormClosing", m.Menu, New FormClosingEventArgs(CloseReason.UserClosing, False))
+                               m.Call("frmYKU0000_MENU_FormClosing", m.Menu, New FormClosingEventArgs(CloseReason.UserClosing, False))
                            End Using
                        End Sub)
             Dim files = Directory.GetFiles(strTo)
