@@ -239,7 +239,7 @@ Public Class cls_有給管理
 
     ''' <summary>Usage rows (日付, 有給種別CD) of 社員No in the month starting dte年月.</summary>
     Public Function Get_有給利用DATA(ByVal dte年月 As Date) As DataTable
-        Dim strSQL As String = "SELECT 日付,有給種別CD FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=? ORDER BY 日付"
+        Dim strSQL As String = "SELECT 日付,有給種別CD FROM D_10_有給情報 WHERE 会社CD=? AND 社員No=? AND DATA区分=? AND 日付>=? AND 日付<=? AND 削除済FLG=0 ORDER BY 日付"
         Return m_clsICF.GetQueryDataSet(strSQL, "t_Tmp", m_Local.int会社CD, m_Local.int社員No, CInt(cls_YKU.EN_有給DATA区分CD.e有給利用DATA),
                                         CInt(dte年月.ToString("yyyyMMdd")), CInt(dte年月.AddMonths(1).AddDays(-1).ToString("yyyyMMdd"))).Tables(0)
     End Function
@@ -375,7 +375,7 @@ Public Class cls_有給管理
             '所定労働時間を求める
             Dim s所定時間 As Decimal = .所定労働時間
             If .所定労働分 > 0 Then
-                s所定時間 += Int(.所定労働分 / 60)
+                s所定時間 += .所定労働分 / 60
             End If
 
 
@@ -387,7 +387,7 @@ Public Class cls_有給管理
                 dec前年残時間 -= dec本年消化時間
                 ' Each time the hours go negative, one day worth s所定時間 hours is borrowed. Example:
                 ' 4 d 2 h left, 3 h used and an 8 h day give 3 d 7 h.
-                Do While (dec前年残時間 < 0)
+                Do While (dec前年残時間 < 0) AndAlso s所定時間 > 0
                     dec前年残時間 += s所定時間
                     dec前年残日数 -= 1
                 Loop
@@ -441,7 +441,7 @@ Public Class cls_有給管理
             strSQL &= m_Local.int最終付与日 & ","            '日付,
             strSQL &= cls_YKU.EN_有給DATA区分CD.e付与DATA & ","         'DATA区分,
             strSQL &= m_Local.int社員No & ","                '社員No,
-            strSQL &= m_Local.int連番 & ","
+            strSQL &= "1,"
             strSQL &= "'" & Replace(m_Local.str氏名, "'", "''") & "',"           '氏名,
             strSQL &= "0,"                                   '有給種別CD,
             strSQL &= "0,"                                   '使用日数,
@@ -581,7 +581,7 @@ Public Class cls_有給管理
             '*** 計算修正 ***//
             dec前年残日数 -= dec本年消化日数
             dec前年残時間 -= dec本年消化時間
-            Do While (dec前年残時間 < 0)
+            Do While (dec前年残時間 < 0) AndAlso cls従業員.日所定労働時間 > 0
                 ' Here a borrowed day is worth the employee's 日所定労働時間 hours, while Create_付与DATA
                 ' uses the company day length.
                 dec前年残時間 += cls従業員.日所定労働時間
@@ -751,7 +751,7 @@ Public Class cls_有給管理
                 End With
 
                 ' Example: 17 h at 8 h per day becomes 2 more days and 1 h.
-                Do While dec消化時間 > 0
+                Do While dec消化時間 > 0 AndAlso s所定時間 > 0
                     If dec消化時間 - s所定時間 >= 0 Then
                         dec消化日数 += 1
                         dec消化時間 = dec消化時間 - s所定時間
@@ -1173,6 +1173,7 @@ Public Class cls_有給管理
             strSQL &= " AND 日付<" & int終了日付
         End If
         strSQL &= " AND DATA区分=" & cls_YKU.EN_有給DATA区分CD.e有給利用DATA       'DATA区分
+        strSQL &= " AND 削除済FLG=0"
         strSQL &= " AND 社員No=" & m_Local.int社員No
         strSQL &= " "
         strSQL &= " ORDER BY "
@@ -1543,7 +1544,7 @@ Public Class cls_有給管理
 
             If dec繰越日数 > 0 Then
                 dec繰越時間 -= dec使用時間
-                Do While dec繰越時間 < 0
+                Do While dec繰越時間 < 0 AndAlso obj社員.日所定労働時間 > 0
                     dec繰越時間 += obj社員.日所定労働時間
                     dec繰越日数 -= 1
                 Loop
@@ -1561,7 +1562,7 @@ Public Class cls_有給管理
                     dec繰越時間 = 0
                     If dec使用時間 > 0 Then
                         dec本年時間 -= dec使用時間
-                        Do While dec本年時間 < 0
+                        Do While dec本年時間 < 0 AndAlso obj社員.日所定労働時間 > 0
                             dec本年時間 += obj社員.日所定労働時間
                             dec本年日数 -= 1
                         Loop

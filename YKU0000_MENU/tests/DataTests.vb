@@ -167,14 +167,37 @@ Public Class DataTests
 
                            ' Used before 20211001: 3.5 days and 9 h, which is 4.5 days and 1 h at the
                            ' employee's 8 h. The rest, 10 - 4.5 days less 1 h, borrows a day of the
-                           ' company's 7 h: 4.5 days 6 h carried; the second grant is 11 days.
+                           ' company's 7 h 30 min: 4.5 days 6.5 h carried; the second grant is 11 days.
                            Dim r = db.ICF.GetQueryDataSet("SELECT * FROM D_10_有給情報 WHERE 日付=? AND DATA区分=?", "t_Tmp", 20211001, 2).Tables(0)
                            Assert.Equal(1, r.Rows.Count)
                            Dim got = From c In {"連番", "繰越使用日数", "繰越使用時間", "繰越残日数", "繰越残時間", "本年残日数", "本年残時間"}
                                      Select Val(r.Rows(0)(c).ToString)
-                           Assert.Equal({1, 4.5, 1, 4.5, 6, 11, 0}, got.ToArray())
+                           Assert.Equal({1, 4.5, 1, 4.5, 6.5, 11, 0}, got.ToArray())
                            Dim s = db.ICF.GetQueryDataSet("SELECT 最新付与日,次回付与日 FROM M_09_社員 WHERE 社員No=1", "t_Tmp").Tables(0).Rows(0)
                            Assert.Equal({20211001, 20221001}, {CInt(s("最新付与日")), CInt(s("次回付与日"))})
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Update_付与DATA_EndsForAnEmployeeWithNoDayLength()
+        TestDb.Run(Sub()
+                       Using db As New TestDb
+                           db.Add会社(1)                              ' 本年から
+                           db.Add社員(1, 20200401, 5, 0, 0)
+                           db.Add有給(1, 20201001, 2, 0, 0, 10)
+                           db.Add有給(1, 20211001, 2, 0, 0, 11)
+                           db.Add有給(1, 20210105, 3, 3)               ' 3 h
+                           Dim cls = New有給(db)
+                           cls.社員No = 1
+                           For Each int取得条件CD In {1, 2}           ' 本年から, 繰越から
+                               db.ICF.ExecQuery("UPDATE M_01_会社 SET 有給取得条件CD=?", int取得条件CD)
+                               cls.最終付与日 = 20211001
+                               Assert.True(cls.Update_付与DATA())
+                               ' No day to borrow: the 3 h stay owed.
+                               Dim r = db.ICF.GetQueryDataSet("SELECT 繰越残日数,繰越残時間 FROM D_10_有給情報 WHERE 日付=? AND DATA区分=?", "t_Tmp", 20211001, 2).Tables(0).Rows(0)
+                               Assert.Equal({10.0, -3.0}, {Val(r(0).ToString), Val(r(1).ToString)})
+                           Next
                        End Using
                    End Sub)
     End Sub

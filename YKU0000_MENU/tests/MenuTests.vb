@@ -52,8 +52,9 @@ Public Class MenuTests
                            db.ICF.ExecQuery("UPDATE M_09_社員 SET 退職日付=20250930 WHERE 社員No=2")
                            Using m As New MenuDriver(db, #10/15/2025#)
                                m.Call("Set_Data")
-                               ' 山田's third grant: 12 days; 11 less 1.5 days and 5 h (one 7 h day borrowed) carried.
-                               Assert.Equal({"25/10/01", "12", "8.5", "2"}, {m.Cell(0, 7), m.Cell(0, 8), m.Cell(0, 9), m.Cell(0, 10)})
+                               ' 山田's third grant: 12 days; 11 less 1.5 days and 5 h (one 7.5 h day borrowed) carried,
+                               ' the 2.5 h shown as 3.
+                               Assert.Equal({"25/10/01", "12", "8.5", "3"}, {m.Cell(0, 7), m.Cell(0, 8), m.Cell(0, 9), m.Cell(0, 10)})
                            End Using
                            Dim t = db.ICF.GetQueryDataSet("SELECT 最新付与日,次回付与日 FROM M_09_社員 ORDER BY 社員No", "t_Tmp").Tables(0)
                            Assert.Equal({20251001, 20261001, 20241001, 20251001},

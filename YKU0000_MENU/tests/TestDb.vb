@@ -39,7 +39,8 @@ Friend NotInheritable Class TestDb
 
     ''' <summary>
     ''' Runs body on a background thread. On an error the code under test opens a message box that
-    ''' would block the run; the test then fails after 30 s and the thread ends with the process.
+    ''' would block the run, or a loop may never end; the test then fails after 30 s and the thread
+    ''' is aborted.
     ''' </summary>
     Public Shared Sub Run(body As Action)
         Dim err As Exception = Nothing
@@ -52,7 +53,9 @@ Friend NotInheritable Class TestDb
                                       End Sub)
         t.IsBackground = True
         t.Start()
-        Assert.True(t.Join(30000), "blocked: a message box is open")
+        Dim blnEnded As Boolean = t.Join(30000)
+        If Not blnEnded Then t.Abort()
+        Assert.True(blnEnded, "blocked: a message box is open or a loop never ends")
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
