@@ -462,6 +462,7 @@ Partial Public Class frmYKU0000_MENU
                             .起動FLG = True
                             If .ShowDialog <> Windows.Forms.DialogResult.OK Then
                                 Me.Close()
+                                End
                             Else
                                 lbl_会社名.Text = .選択会社名
                                 m_Local.int会社CD = .選択会社CD
