@@ -118,10 +118,10 @@ Public Class frmYKU0911_有給管理設定
         '登録処理
         Me.Cursor = Cursors.WaitCursor
         If Me.Save_給与賞与項目() Then
-        End If
-        MessageBox.Show("登録しました。", "確認 - " & m_Local.strAppName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+            MessageBox.Show("登録しました。", "確認 - " & m_Local.strAppName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
 
-        m_Local.blnChangeFlg = False
+            m_Local.blnChangeFlg = False
+        End If
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -138,6 +138,7 @@ Public Class frmYKU0911_有給管理設定
         If Not Check_Input() Then Exit Function
 
         m_Local.blnChangeFlg = False
+        Save_給与賞与項目 = True
 
     End Function
     ''' <summary>
@@ -173,6 +174,7 @@ Public Class frmYKU0911_有給管理設定
         Else
             If Not Insert_給与賞与項目(strITEM_KIND, intITEMCD, "課税・非課税", int課税と非課税のチェック) Then GoTo JUMP_Set_非課税情報
         End If
+        Set_非課税情報 = True
 
 JUMP_Set_非課税情報:
         Exit Function
