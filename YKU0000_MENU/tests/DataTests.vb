@@ -213,6 +213,8 @@ Public Class DataTests
                            db.Add有給(1, 20211001, 3, 24)              ' 1 day
                            db.Add有給(1, 20211201, 3, 12)              ' half a day
                            db.Add有給(1, 20220110, 3, 3)               ' 3 h
+                           db.Add有給(1, 20211115, 3, 24)              ' deleted: not counted
+                           db.ICF.ExecQuery("UPDATE D_10_有給情報 SET 削除済FLG=1 WHERE 日付=?", 20211115)
                            Dim cls = New有給(db)
                            cls.社員No = 1
                            Dim 前年 As Decimal, 本年 As Decimal, 時間 As Decimal
